@@ -1,0 +1,54 @@
+Partial Class MenuNew
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DisplayTimingTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisplayPromptsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LockUp2ndResponderToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblOptionList As System.Windows.Forms.Label
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackgroundColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetDefaultSystemColorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents btnHideMenu As System.Windows.Forms.Button
+    Friend WithEvents KeepStatsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbPPT As System.Windows.Forms.RadioButton
+    Friend WithEvents ContactSelviVioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResetProgramDefaultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiClassic As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiQuestions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiLeaderboard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCutThroat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiNone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCompMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RFWirelessOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangePowerLevelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeChannelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeTranmitterCodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents tsmiComputerSpotter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelFreqChange As System.Windows.Forms.Label
+    Public WithEvents TextMathBonus As System.Windows.Forms.TextBox
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ActivateResponseTimerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MathTimerContinuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents TextResponseTimer As System.Windows.Forms.TextBox
+    Public WithEvents LabelResposeTimer As System.Windows.Forms.Label
+    Friend WithEvents SwapSidesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents TextScoreIncrement As System.Windows.Forms.TextBox
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ScienceBowlSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComputerVoiceSpotterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayersPerTeamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayersPerTeam4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayersPerTeam5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents DynamicToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuestionOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTipSound As System.Windows.Forms.ToolTip
+End Class

@@ -1,0 +1,3 @@
+namespace AxHIDagentXControl1 {
+    using System.Windows.Forms;
+}
