@@ -175,11 +175,11 @@ Partial Class CutThroat
             If SBTextLine(Qnum) <> "" Then
                 ' Left returns the whole string when it is shorter than the count, so short lines
                 ' simply fail the match.
-                If Left(SBTextLine(Qnum), 7) <> "TOSS-UP" Then
-                    If Left(SBTextLine(Qnum), 5) <> "BONUS" Then
-                        If Left(SBTextLine(Qnum), 10) <> "High Schoo" Then
-                            If Left(SBTextLine(Qnum), 12) <> "Middle Schoo" Then
-                                If Left(SBTextLine(Qnum), 8) <> sbTxtFile Then
+                If Strings.Left(SBTextLine(Qnum), 7) <> "TOSS-UP" Then
+                    If Strings.Left(SBTextLine(Qnum), 5) <> "BONUS" Then
+                        If Strings.Left(SBTextLine(Qnum), 10) <> "High Schoo" Then
+                            If Strings.Left(SBTextLine(Qnum), 12) <> "Middle Schoo" Then
+                                If Strings.Left(SBTextLine(Qnum), 8) <> sbTxtFile Then
                                     Exit Do
                                 End If
                             End If
@@ -190,7 +190,7 @@ Partial Class CutThroat
             Qnum += 1
         Loop
 
-        If Left(SBTextLine(Qnum), 3) = "EOF" Then
+        If Strings.Left(SBTextLine(Qnum), 3) = "EOF" Then
             MsgBox("End of question Set")
             Qnum = 0
             Exit Sub
@@ -198,8 +198,8 @@ Partial Class CutThroat
 
         ' Text lines are joined with no separator. Only the last line ending in "png" is kept, as
         ' the image name.
-        Do While Left(SBTextLine(Qnum), 6) <> "ANSWER"
-            If Right(SBTextLine(Qnum), 3) <> "png" Then
+        Do While Strings.Left(SBTextLine(Qnum), 6) <> "ANSWER"
+            If Strings.Right(SBTextLine(Qnum), 3) <> "png" Then
                 s = s & SBTextLine(Qnum)
                 Qnum += 1
             Else
@@ -229,7 +229,7 @@ Partial Class CutThroat
         Qnum += 1
         ' A solution line directly after the answer is optional, and it is consumed here so the
         ' next scan starts past it.
-        If Left(SBTextLine(Qnum), 6) = "(Solut" Then
+        If Strings.Left(SBTextLine(Qnum), 6) = "(Solut" Then
             strSolution = SBTextLine(Qnum)
             Qnum += 1
         End If
@@ -252,7 +252,7 @@ Partial Class CutThroat
 
         ' An image line after the answer or solution is shown with the answer and then consumed.
         ' The test needs the dot, unlike the "png" test used while collecting the question.
-        If Right(SBTextLine(Qnum), 4) = ".png" Then
+        If Strings.Right(SBTextLine(Qnum), 4) = ".png" Then
             pngFile = SBTextLine(Qnum)
             WebBrowser1.Navigate(pngDirectory & pngFile)
             WebBrowser1.Visible = True

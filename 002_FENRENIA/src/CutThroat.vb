@@ -84,6 +84,8 @@ Partial Class CutThroat
     Public tossuptime As Short
     Public auxillarytime As Short
     Public timeouttime As Short
+    Public Increment As Short
+    Public CutNumber As Integer
 
 
     ''' <summary>

@@ -75,6 +75,7 @@ Partial Friend Class LeaderBoard
     ''' All four time limits share the one Short type, so each must stay within -32768 to 32767.
     ''' </summary>
     Public bonustime, tossuptime, auxillarytime, timeouttime As Short
+    Public Increment As Short
 
     Private bAlphateam
 

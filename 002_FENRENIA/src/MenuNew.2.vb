@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class MenuNew
     Inherits System.Windows.Forms.Form
 
-    Private Sub MenuNew_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuNew_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' SwapSides is only ever enabled here, never disabled.
         If tsmiClassic.Checked = True Then SwapSidesToolStripMenuItem.Enabled = True
         CompModerator.ListBox1.SelectedIndex = -1
@@ -20,7 +20,7 @@ Partial Public Class MenuNew
         _Text_0_GotFocus(sender, e)
     End Sub
 
-    Private Sub MenuNew_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub MenuNew_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Restores the main window whatever the user answers to the save prompt below.
         MainForm.WindowState = FormWindowState.Normal
         If PC_Consts.NoSetUpFlag = True Then
@@ -31,7 +31,7 @@ Partial Public Class MenuNew
     End Sub
 
     Private Sub MenuNew_Load(ByVal sender As System.Object,
-    ByVal e As System.EventArgs)
+    ByVal e As System.EventArgs) Handles Me.Load
 
         Dim strPath As String
         strPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments

@@ -83,6 +83,7 @@ Partial Public Class MenuNew
         strName(67, 1) = TextScoreIncrement.Text
         strName(80, 1) = TextColor
         strName(81, 1) = BackGndColor
+        strName(82, 1) = PlayersperTeam
 
         If DisplayTimingTabsToolStripMenuItem.Checked = True Then
             strName(84, 1) = "true"

@@ -17,6 +17,7 @@ Partial Class MenuNew
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents rbPPT As System.Windows.Forms.RadioButton
     Friend WithEvents ContactSelviVioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContactTripleQToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetProgramDefaultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmiClassic As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmiQuestions As System.Windows.Forms.ToolStripMenuItem

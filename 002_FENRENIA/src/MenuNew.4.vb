@@ -160,7 +160,7 @@ Partial Public Class MenuNew
         End If
     End Sub
 
-    Private Sub ContactSelviVioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactSelviVioToolStripMenuItem.Click
+    Private Sub ContactSelviVioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactTripleQToolStripMenuItem.Click
 
         SelviVio.Show()
     End Sub
@@ -634,6 +634,20 @@ Partial Public Class MenuNew
             ' Swapping sides is disabled for Leaderboard and CutThroat. Only the side-based
             ' layouts keep it.
             SwapSidesToolStripMenuItem.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub tsmiClassic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiClassic.Click
+
+        ' Same rule as Leaderboard: at least one scoreboard choice stays checked.
+        If tsmiLeaderboard.Checked = False And tsmiCutThroat.Checked = False And ClassicScoreboard9X16ToolStripMenuItem.Checked = False Then
+            tsmiClassic.Checked = True
+        End If
+
+        ' Classic is a side-based layout, so it keeps Swap Sides.
+        If tsmiClassic.Checked = True Then
+            SwapSidesToolStripMenuItem.Enabled = True
         End If
 
     End Sub

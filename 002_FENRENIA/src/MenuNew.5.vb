@@ -84,7 +84,7 @@ Partial Public Class MenuNew
             WriteOptionList()
         End If
     End Sub
-    Private Sub QuestionOptionsToolStripMenuItem_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuestionOptionsToolStripMenuItem_CheckStateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuestionOptionsToolStripMenuItem.CheckStateChanged
         If QuestionOptionsToolStripMenuItem.Checked = True Then
             CompModerator.Show()
         End If

@@ -91,19 +91,19 @@ Partial Friend Class ScoreBoard
 			' Skips blank lines, section headers and any line whose first 8 characters equal
 			' sbTxtFile. The first line that matches none of these starts the question. An "EOF"
 			' line also stops the skip, and the next test catches it.
-			If Not (PC_Consts.SBTextLine(PC_Consts.Qnum) = "" Or Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 7) = "TOSS-UP" Or Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 5) = "BONUS" Or Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 10) = "High Schoo" Or Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 12) = "Middle Schoo" Or Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 8) = PC_Consts.sbTxtFile) Then Exit Do
+			If Not (PC_Consts.SBTextLine(PC_Consts.Qnum) = "" Or Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 7) = "TOSS-UP" Or Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 5) = "BONUS" Or Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 10) = "High Schoo" Or Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 12) = "Middle Schoo" Or Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 8) = PC_Consts.sbTxtFile) Then Exit Do
 
 			PC_Consts.Qnum = PC_Consts.Qnum _
 			 + 1
 		Loop
-		If Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) = "EOF" Then
+		If Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) = "EOF" Then
 			MsgBox("End of question Set")
 		Else
 			' Joins every line up to the ANSWER line, with no separator, into the question text.
 			' Lines ending in "png" are kept as the picture name and not added to the text; if
 			' there are several, the last one wins.
-			While Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER"
-				If Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "png" Then
+			While Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER"
+				If Strings.Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "png" Then
 					st1 = st1 & PC_Consts.SBTextLine(PC_Consts.Qnum)
 
 					PC_Consts.Qnum = PC_Consts.Qnum _
@@ -140,7 +140,7 @@ Partial Friend Class ScoreBoard
 			 + 1
 			' A solution is taken only from the line right after the answer. strSolution was
 			' cleared at the start, so with no such line the Solution button stays hidden.
-			If Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) = "(Solut" Then
+			If Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) = "(Solut" Then
 				PC_Consts.strSolution = PC_Consts.SBTextLine(PC_Consts.Qnum)
 
 				PC_Consts.Qnum = PC_Consts.Qnum _
@@ -166,7 +166,7 @@ Partial Friend Class ScoreBoard
 		' After the question is read, Qnum sits on the line after the answer or solution. If that
 		' line ends in ".png", it is the answer picture and is consumed, so a second press does
 		' not reload it.
-		If Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 4) = ".png" Then
+		If Strings.Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 4) = ".png" Then
 			pngFile = PC_Consts.SBTextLine(PC_Consts.Qnum)
 
 			WebBrowser1.Navigate(PC_Consts.pngDirectory & pngFile)
@@ -228,7 +228,7 @@ Partial Friend Class ScoreBoard
 			' The label is the only store of the team total; the next click reads it back with
 			' Val. Str adds a leading space for non-negative numbers, and Right keeps three
 			' characters: 40 gives " 40" and -10 gives "-10".
-			ascorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			ascorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 			ScoreIncreasedFlag = True
 		End If
 		If Button = System.Windows.Forms.MouseButtons.Right Then
@@ -249,7 +249,7 @@ Partial Friend Class ScoreBoard
 
 			End If
 
-			ascorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			ascorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 		End If
 
 	End Sub
@@ -276,7 +276,7 @@ Partial Friend Class ScoreBoard
 			If namelabel.Text = "Bonus" Or namelabel.Text = "Timer Expired" Then
 
 			End If
-			bscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			bscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 			ScoreIncreasedFlag = True
 		End If
 		If Button = System.Windows.Forms.MouseButtons.Right Then
@@ -294,7 +294,7 @@ Partial Friend Class ScoreBoard
 
 			End If
 
-			bscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			bscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 		End If
 
 	End Sub
@@ -322,7 +322,7 @@ Partial Friend Class ScoreBoard
 
 			End If
 
-			bscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			bscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 			ScoreIncreasedFlag = True
 		End If
 		If Button = System.Windows.Forms.MouseButtons.Right Then
@@ -341,7 +341,7 @@ Partial Friend Class ScoreBoard
 
 			End If
 
-			bscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			bscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 		End If
 
 	End Sub
@@ -368,7 +368,7 @@ Partial Friend Class ScoreBoard
 			If namelabel.Text = "Bonus" Or namelabel.Text = "Timer Expired" Then
 
 			End If
-			gscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			gscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 			ScoreIncreasedFlag = True
 		End If
 		If Button = System.Windows.Forms.MouseButtons.Right Then
@@ -385,7 +385,7 @@ Partial Friend Class ScoreBoard
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
 			End If
-			gscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			gscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 		End If
 
 	End Sub
@@ -412,7 +412,7 @@ Partial Friend Class ScoreBoard
 			If namelabel.Text = "Bonus" Or namelabel.Text = "Timer Expired" Then
 
 			End If
-			gscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			gscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 			ScoreIncreasedFlag = True
 		End If
 		If Button = System.Windows.Forms.MouseButtons.Right Then
@@ -429,7 +429,7 @@ Partial Friend Class ScoreBoard
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
 			End If
-			gscorelabel.Text = Right(Str(PC_Consts.Score), 3)
+			gscorelabel.Text = Strings.Right(Str(PC_Consts.Score), 3)
 		End If
 
 	End Sub

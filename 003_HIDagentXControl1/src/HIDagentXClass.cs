@@ -388,6 +388,21 @@ namespace HIDagentXControl1
         [DispId(105)]
         public extern virtual int FindRptIndex([In] int AllVarIndex);
         /// <summary>
+        /// Search and trace settings; the ids match those declared on IHIDagentX.
+        /// </summary>
+        [DispId(106)]
+        public extern virtual bool ShowOperations { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(107)]
+        public extern virtual bool Verbose { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(108)]
+        public extern virtual bool SearchOnPID { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(109)]
+        public extern virtual bool SearchOnVID { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(110)]
+        public extern virtual int VID_To_Match { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        [DispId(111)]
+        public extern virtual int PID_to_Match { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+        /// <summary>
         /// The members from DispId 132 on belong to the hosting control's display and component
         /// surface rather than to device access.
         /// </summary>
@@ -421,6 +436,15 @@ namespace HIDagentXControl1
         [DispId(-552)]
         public extern virtual void AboutBox();
         #endregion
+        #endregion
+        #region IHIDagentXEvents_Event Members
+        public extern virtual event IHIDagentXEvents_OnCloseIntfEventHandler OnCloseIntf;
+        public extern virtual event IHIDagentXEvents_OnConnectEventHandler OnConnect;
+        public extern virtual event IHIDagentXEvents_OnDisconnectEventHandler OnDisconnect;
+        public extern virtual event IHIDagentXEvents_OnDisplayEventHandler OnDisplay;
+        public extern virtual event IHIDagentXEvents_OnOpenIntfEventHandler OnOpenIntf;
+        public extern virtual event IHIDagentXEvents_OnRptArrivalEventHandler OnRptArrival;
+        public extern virtual event IHIDagentXEvents_OnRptSelectionEventHandler OnRptSelection;
         #endregion
     }
 }

@@ -291,6 +291,23 @@ namespace HIDagentXControl1
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(105)]
         int FindRptIndex([In] int AllVarIndex);
         /// <summary>
+        /// Search and trace settings that the program sets before Startup and OpenAllMatchingIntfs.
+        /// Their ids are not known from the control's type library here; 106 to 111 are simply
+        /// free in this list.
+        /// </summary>
+        [DispId(106)]
+        bool ShowOperations { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(106)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(106)] set; }
+        [DispId(107)]
+        bool Verbose { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(107)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(107)] set; }
+        [DispId(108)]
+        bool SearchOnPID { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(108)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(108)] set; }
+        [DispId(109)]
+        bool SearchOnVID { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(109)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(109)] set; }
+        [DispId(110)]
+        int VID_To_Match { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(110)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(110)] set; }
+        [DispId(111)]
+        int PID_to_Match { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(111)] get; [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(111)] set; }
+        /// <summary>
         /// Members from 132 upward and the negative DispId below sit far from the device members.
         /// Their ids must still be kept as declared so that dispatch calls reach the matching
         /// member.
@@ -314,4 +331,60 @@ namespace HIDagentXControl1
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(-552)]
         void AboutBox();
     }
+
+    /// <summary>
+    /// The coclass interface: a variable of this type is created as HIDagentXClass. It takes the
+    /// Guid of the default interface IHIDagentX and adds the events.
+    /// </summary>
+    [ComImport, Guid("45DBB058-0C0A-4349-B17E-9347F125BAE4"), CoClass(typeof(HIDagentXClass))]
+    public interface HIDagentX : IHIDagentX, IHIDagentXEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// The control's outgoing (event) interface, implemented by the sink that receives the calls.
+    /// Its IID and dispatch ids are not known here; nothing reaches it through COM in this build.
+    /// </summary>
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    public interface IHIDagentXEvents
+    {
+        void OnCloseIntf(int numStillOpen, string intfName, int intfHandle);
+        void OnConnect(int numConnected, string newIntfName);
+        void OnDisconnect(int numConnected, string intfName);
+        void OnDisplay(string displayString);
+        void OnOpenIntf(int connIntfIndex, int openIntfIndex, int numOpen, string intfName);
+        void OnRptArrival(int rptIndexInIntf, int allRptIndex);
+        void OnRptSelection(int allRptIndex);
+    }
+
+    /// <summary>
+    /// The events of IHIDagentXEvents as .NET events, one delegate per event method with the same
+    /// parameters.
+    /// </summary>
+    [ComVisible(false)]
+    public interface IHIDagentXEvents_Event
+    {
+        event IHIDagentXEvents_OnCloseIntfEventHandler OnCloseIntf;
+        event IHIDagentXEvents_OnConnectEventHandler OnConnect;
+        event IHIDagentXEvents_OnDisconnectEventHandler OnDisconnect;
+        event IHIDagentXEvents_OnDisplayEventHandler OnDisplay;
+        event IHIDagentXEvents_OnOpenIntfEventHandler OnOpenIntf;
+        event IHIDagentXEvents_OnRptArrivalEventHandler OnRptArrival;
+        event IHIDagentXEvents_OnRptSelectionEventHandler OnRptSelection;
+    }
+
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnCloseIntfEventHandler(int numStillOpen, string intfName, int intfHandle);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnConnectEventHandler(int numConnected, string newIntfName);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnDisconnectEventHandler(int numConnected, string intfName);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnDisplayEventHandler(string displayString);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnOpenIntfEventHandler(int connIntfIndex, int openIntfIndex, int numOpen, string intfName);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnRptArrivalEventHandler(int rptIndexInIntf, int allRptIndex);
+    [ComVisible(false)]
+    public delegate void IHIDagentXEvents_OnRptSelectionEventHandler(int allRptIndex);
 }

@@ -37,6 +37,17 @@ namespace POWERPOINTVIEWERLib
         //
         // Giao diện công khai từ cotype PowerPointViewer
         //
+        [DispId(1)]
+        public virtual extern string LicenseKey
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+
         [DispId(2)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void Next();
@@ -91,6 +102,15 @@ namespace POWERPOINTVIEWERLib
     [ComImport()]
     public interface _DPowerPointViewer
     {
+        [DispId(1)]
+        string LicenseKey
+        {
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+
         [DispId(2)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void Next();
@@ -145,5 +165,35 @@ namespace POWERPOINTVIEWERLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void AboutBox();
+    }
+
+    /// <summary>
+    /// The coclass interface: "new PowerPointViewer()" creates PowerPointViewerClass.
+    /// </summary>
+    [ComImport()]
+    [Guid("5E0BBB25-6F8D-4FDB-9AC1-90F0B6613A44")]
+    [CoClass(typeof(PowerPointViewerClass))]
+    public interface PowerPointViewer : _DPowerPointViewer, _DPowerPointViewerEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// The control's event dispatch interface; it declares no events that any caller handles.
+    /// </summary>
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [Guid("ED761C21-3818-4646-923D-7C5E942C3253")]
+    [ComImport()]
+    public interface _DPowerPointViewerEvents
+    {
+    }
+
+    /// <summary>
+    /// The .NET event view of _DPowerPointViewerEvents, served by the event provider.
+    /// </summary>
+    [ComEventInterface(typeof(_DPowerPointViewerEvents), typeof(_DPowerPointViewerEvents_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    public interface _DPowerPointViewerEvents_Event
+    {
     }
 }

@@ -1,0 +1,85 @@
+Imports System.Reflection
+Imports HIDagentXStub
+
+''' <summary>
+''' Runs the program in the test process as a fresh start would: the shared state and the default
+''' form instances are cleared, the device stand-in is set up with the given model and module
+''' count, and MainForm's default instance is shown. Message boxes are answered by Answer and
+''' their texts kept in Messages.
+''' </summary>
+Module ProgramRun
+    Public ReadOnly Messages As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents DialogTimer As New Timer With {.Interval = 50}
+
+    Public ReadOnly SetUpFile As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "InqSetUp.txt")
+
+    Public ReadOnly Property Forms As FENRENIA.My.MyProject.MyForms
+        Get
+            Return FENRENIA.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Function Start(Optional model As Integer = 4097, Optional modules As Integer = 2) As FENRENIA.MainForm
+        ' The set-up file of a user who has saved one: the shipped default for the model.
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, If(model = 712, "Inq5SetUp.txt", "Inq4SetUp.txt")), SetUpFile, True)
+        Dim program As Assembly = GetType(FENRENIA.MainForm).Assembly
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        For Each p In GetType(FENRENIA.My.MyProject.MyForms).GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Forms, Nothing)
+        Next
+        For Each t In program.GetTypes()
+            Dim def = t.GetField("m_vb6FormDefInstance", BindingFlags.Static Or BindingFlags.NonPublic)
+            If def IsNot Nothing Then def.SetValue(Nothing, Nothing)
+        Next
+        For Each f In GetType(FENRENIA.PC_Consts).GetFields(BindingFlags.Static Or BindingFlags.Public)
+            If f.FieldType.IsArray Then
+                Array.Clear(CType(f.GetValue(Nothing), Array), 0, CType(f.GetValue(Nothing), Array).Length)
+            ElseIf f.FieldType IsNot GetType(Object) Then
+                f.SetValue(Nothing, If(f.FieldType.IsValueType, Activator.CreateInstance(f.FieldType), Nothing))
+            End If
+        Next
+        Environment.SetEnvironmentVariable("HIDAGENTX_MODEL", model.ToString())
+        Environment.SetEnvironmentVariable("HIDAGENTX_MODULES", modules.ToString())
+        HIDagentXDevice.Reset()
+        Messages.Clear()
+        Answer = DialogResult.OK
+        DialogTimer.Start()
+        Forms.MainForm.Show()
+        Pump()
+        Return Forms.MainForm
+    End Function
+
+    ''' <summary>Lets the forms handle their pending events and timers for the given time.</summary>
+    Public Sub Pump(Optional milliseconds As Integer = 100)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While DateTime.Now < until
+    End Sub
+
+    ''' <summary>A button press on a module, read by the program's polling.</summary>
+    Public Sub Press(moduleNumber As Integer, data1 As Integer, Optional data3 As Integer = &HFF, Optional data4 As Integer = 0)
+        HIDagentXDevice.Press(moduleNumber, data1, data3, data4)
+        Pump(200)
+    End Sub
+
+    Private Sub DialogTimer_Tick(sender As Object, e As EventArgs) Handles DialogTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name.Contains("MessageBox") Then
+                Messages.Add(MessageText(f))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    Private Function MessageText(box As Form) As String
+        For Each field In box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+            If field.FieldType Is GetType(String) AndAlso field.GetValue(box) IsNot Nothing AndAlso field.GetValue(box) <> box.Text Then Return field.GetValue(box)
+        Next
+        Return box.Text
+    End Function
+End Module
