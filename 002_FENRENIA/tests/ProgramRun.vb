@@ -10,6 +10,8 @@ Imports HIDagentXStub
 Module ProgramRun
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>The file an Open or Save dialog chooses.</summary>
+    Public FileToChoose As String
     Private WithEvents DialogTimer As New Timer With {.Interval = 50}
 
     Public ReadOnly SetUpFile As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "InqSetUp.txt")
@@ -72,9 +74,27 @@ Module ProgramRun
             If f.GetType().Name.Contains("MessageBox") Then
                 Messages.Add(MessageText(f))
                 f.DialogResult = Answer
+            ElseIf f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                Dim controls = AllControls(f)
+                Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                If fileName Is Nothing Then
+                    f.DialogResult = Answer
+                Else
+                    fileName.Text = FileToChoose
+                    controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+                End If
             End If
         Next
     End Sub
+
+    Private Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(AllControls(c))
+        Next
+        Return found
+    End Function
 
     Private Function MessageText(box As Form) As String
         For Each field In box.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)

@@ -25,6 +25,6 @@ Public Class TitleScreenTests
     Public Sub Model712ShowsTheReceiverChannel()
         Dim main = Start(712, 1)
         Assert.Contains("712", main.PidLabel.Text)
-        Assert.Equal(1, FENRENIA.PC_Consts.RFChannel)
+        Assert.Contains("Inquisitor RF Module is connected and working. Reciever Channel: 1", main.ResultsMemo.Text)
     End Sub
 End Class
