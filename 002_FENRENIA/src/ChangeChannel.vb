@@ -1,5 +1,5 @@
 ''' <summary>
-''' RF receiver channel; 0 leaves the channel unchanged.
+''' RF receiver channel; 0 leaves the channel unchanged. OK sends a new channel to the receiver.
 ''' </summary>
 Public Class ChangeChannel
     Inherits System.Windows.Forms.Form
@@ -23,6 +23,13 @@ Public Class ChangeChannel
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If Val(TextBox2.Text) <> 0 Then
+            ' The receiver takes the value that follows the RF code mode command.
+            MainForm.ChangeRvcCode()
+            Cmd1 = CInt(Val(TextBox2.Text))
+            MainForm.ChangeUnitCode()
+        End If
+        MenuNew.WriteOptionList()
         Me.Hide()
     End Sub
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' RF transmit power level; 9 leaves the level unchanged.
+''' RF transmit power level; 9 leaves the level unchanged. OK sends a new level to the receiver.
 ''' </summary>
 Public Class ChangePowerLevel
     Inherits System.Windows.Forms.Form
@@ -23,6 +23,13 @@ Public Class ChangePowerLevel
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If Val(TextBox2.Text) <> 9 Then
+            ' The receiver takes the value that follows the RF code mode command.
+            MainForm.ChangeRvcCode()
+            Cmd1 = CInt(Val(TextBox2.Text))
+            MainForm.ChangeUnitCode()
+        End If
+        MenuNew.WriteOptionList()
         Me.Hide()
     End Sub
 End Class

@@ -16,8 +16,9 @@
 //   ClearArm sends no &H7D, is armed by &H7C, and its next read is idle whatever). An armed
 //   module latches the first press queued for it, if it has none yet, and gives it in every read
 //   until &H7C. A press for a module that is not armed, or that already holds one, is dropped when
-//   the module is next read, as the buttons do nothing then. All other commands (&H7F, &H16, &HF0,
-//   LEDs 1-4, codes) are taken and do nothing here.
+//   the module is next read, as the buttons do nothing then. On a model 712, &HF0 makes the
+//   receiver take the next command value as its channel, which later ID replies give. All other
+//   commands (&H7F, &H16, LEDs 1-4) are taken and do nothing here.
 //
 // Settings, read from environment variables when the class is first used and again by Reset():
 //   HIDAGENTX_MODEL    the model number, reported as product ID (default 4097)
@@ -55,7 +56,7 @@ namespace HIDagentXStub
         /// </summary>
         private class Module
         {
-            public bool Armed, IdPending, IdleOwed;
+            public bool Armed, IdPending, IdleOwed, ChannelPending;
             public int[] Hit;
         }
 
@@ -245,8 +246,18 @@ namespace HIDagentXStub
                 if (m >= modules.Length)
                     return;
                 Module module = modules[m];
+                if (module.ChannelPending)
+                {
+                    // After &HF0 the receiver takes the next value as its channel.
+                    module.ChannelPending = false;
+                    channel = command;
+                    return;
+                }
                 switch (command)
                 {
+                    case 0xF0: // RF code mode (model 712)
+                        module.ChannelPending = model == 712;
+                        break;
                     case 123: // ID mode
                         module.IdPending = true;
                         break;
