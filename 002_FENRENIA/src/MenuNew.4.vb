@@ -25,6 +25,8 @@ Partial Public Class MenuNew
         frmStats.Close()
 
         FillNameArray()
+        ' The names and options of this match are loaded again at the next start.
+        SaveRescueFile()
         FillPlayerStats()
 
         'open scoreboard form

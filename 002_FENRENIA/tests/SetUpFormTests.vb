@@ -179,11 +179,13 @@ Public Class SetUpFormTests
     End Sub
 
     <Fact>
-    Public Sub GoToPlayOpensTheChosenBoard()
+    Public Sub GoToPlayOpensTheChosenBoardAndKeepsTheNames()
         Dim menu = OpenSetUp()
         menu.tsmiCutThroat.PerformClick()
+        menu._Text_0.Text = "Owls"
         menu.btnHideMenu.PerformClick()
         Pump()
+        Assert.Equal("Owls", File.ReadAllLines(SetUpFile)(1))
         Assert.Equal(3, FENRENIA.PC_Consts.ScoreBoardFlag)
         Assert.True(Forms.CutThroat.Visible)
         Assert.False(menu.Visible)
