@@ -293,6 +293,8 @@ Partial Public Class MenuNew
         sString = filestream.ReadLine
         ' A missing or non-numeric count line gives 0.
         Qnum = CInt(Val(sString))
+        ' The boards play Q<CurrentQuestNum>.wav next; 1 means no question of the set played yet.
+        CurrentQuestNum = 1
         sString = filestream.ReadLine
         MsgBox(sString)
         QuestionFile = CStr(True)

@@ -92,9 +92,9 @@ Public Class VoiceRecorder
 
     Private Sub btnFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinish.Click
         Dim Infopath As String
-        Infopath = SetUpFilePath & "\VRQ" & txtFolder.Text & "\VRQInfo.txt"
+        Infopath = SetUpFilePath & "\VRQ" & txtFolder.Text & "\Info.txt"
         Dim FileWriter As StreamWriter = New StreamWriter(Infopath)
-        FileWriter.WriteLine("VRQ")
+        FileWriter.WriteLine("VRQuestions")
         ' counter is already the number of the next question, so the count written is counter - 1.
         ' For example, after Next moves from A2 to Q3 it writes 2, with Str's leading space.
         FileWriter.WriteLine(Str(counter - 1))

@@ -1,0 +1,113 @@
+Imports System.Reflection
+
+''' <summary>
+''' The Voice Recorder (Question Tools > Voice Recorder) records a question set through winmm's
+''' stand-in, and the Computer Moderator loads the set it writes.
+''' </summary>
+Public Class VoiceRecorderTests
+    Private Shared ReadOnly Documents As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+
+    ''' <summary>The set-up form's Question Tools > Voice Recorder, with the set's folder made.</summary>
+    Private Shared Function OpenRecorder(folder As String) As FENRENIA.VoiceRecorder
+        Start().DoneBtn.PerformClick()
+        Pump()
+        Forms.MenuNew.VoiceRecorderToolStripMenuItem.PerformClick()
+        Pump()
+        Dim recorder = Forms.VoiceRecorder
+        recorder.txtFolder.Text = folder
+        recorder.btnCreateDirectory.PerformClick()
+        Return recorder
+    End Function
+
+    ''' <summary>RECORD, a moment of speech, STOP.</summary>
+    Private Shared Sub RecordClip(recorder As FENRENIA.VoiceRecorder)
+        recorder.btnRecord.PerformClick()
+        Pump(250)
+        recorder.btnRecord.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CreateMakesTheSetFolder()
+        Dim recorder = OpenRecorder("Create")
+        Assert.True(Directory.Exists(Path.Combine(Documents, "VRQCreate")))
+        Assert.Equal(Drawing.Color.Lime, recorder.txtFolder.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub RecordThenStopSavesTheClipUnderTheNameShown()
+        Dim recorder = OpenRecorder("Record")
+        recorder.btnRecord.PerformClick()
+        Assert.Equal("Stop", recorder.btnRecord.Text)
+        Pump(250)
+        recorder.btnRecord.PerformClick()
+        Assert.Equal("Record", recorder.btnRecord.Text)
+        Assert.True(recorder.btnPlay.Enabled)
+        Assert.True(File.Exists(Path.Combine(Documents, "VRQRecord", "Q1.wav")))
+    End Sub
+
+    <Fact>
+    Public Sub PlayPlaysTheClipShown()
+        Dim recorder = OpenRecorder("Play")
+        RecordClip(recorder)
+        recorder.btnPlay.PerformClick()
+        Pump()
+        Assert.EndsWith("\VRQPlay\Q1.wav", Messages.Last())
+        Assert.True(File.Exists(Messages.Last()))
+        My.Computer.Audio.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub NextStepsFromEachQuestionToItsAnswerAndOn()
+        Dim recorder = OpenRecorder("Next")
+        Dim names As New List(Of String) From {recorder.txtFileName.Text}
+        For i = 1 To 4
+            recorder.btnNext.PerformClick()
+            names.Add(recorder.txtFileName.Text)
+        Next
+        Assert.Equal({"Q1.wav", "A1.wav", "Q2.wav", "A2.wav", "Q3.wav"}, names)
+    End Sub
+
+    <Fact>
+    Public Sub FinishedSetLoadsInTheComputerModerator()
+        Dim recorder = OpenRecorder("Load")
+        recorder.TextBox2.Text = "Two recorded questions"
+        For i = 1 To 4
+            RecordClip(recorder)
+            recorder.btnNext.PerformClick()
+        Next
+        recorder.btnFinish.PerformClick()
+        Pump()
+        Assert.False(recorder.Visible)
+
+        Forms.MenuNew.ComputerModeratorToolStripMenuItem.PerformClick()
+        Pump()
+        FileToOpen = Path.Combine(Documents, "VRQLoad", "Info.txt")
+        FileDialogTimer.Start()
+        Forms.CompModerator.ListBox1.SelectedIndex = 5
+        FileDialogTimer.Stop()
+        Pump()
+
+        Assert.True(FENRENIA.PC_Consts.VRFlag)
+        Assert.Equal(2, FENRENIA.PC_Consts.Qnum)
+        Assert.Equal(1, FENRENIA.PC_Consts.CurrentQuestNum)
+        Assert.Equal("Two recorded questions", Messages.Last())
+        For Each clip In {"Q1", "A1", "Q2", "A2"}
+            Assert.True(File.Exists(FENRENIA.PC_Consts.VRPath & clip & ".wav"), clip)
+        Next
+    End Sub
+
+    ' The loader asks for the set's Info.txt with its own open-file dialog: this answers it.
+    Private Shared FileToOpen As String
+    Private Shared WithEvents FileDialogTimer As New Timer With {.Interval = 50}
+
+    Private Shared Sub FileDialogTimer_Tick(sender As Object, e As EventArgs) Handles FileDialogTimer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "DialogForm" Then
+                Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+                Dim dialog = f.GetType().GetField("owner", flags).GetValue(f)
+                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = FileToOpen
+                CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+            End If
+        Next
+    End Sub
+End Class
