@@ -27,6 +27,8 @@ Partial Friend Class CutThroat
 	''' e.Cancel is not set, so the close still goes ahead after the menu is shown.
 	''' </summary>
 	Private Sub ScoreBoard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+		' Closing the board by hand carries its statistics back as the Set-up Menu button does.
+		If e.CloseReason = CloseReason.UserClosing Then Commandsetupmenu_Click_1(Commandsetupmenu, e)
 		MenuNew.Show()
 		Me.Hide()
 	End Sub
@@ -196,7 +198,7 @@ Partial Friend Class CutThroat
 		MenuNew.Show()
 	End Sub
 	
-	Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Commandsetupmenu.MouseMove
 		
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
@@ -204,7 +206,7 @@ Partial Friend Class CutThroat
 	End Sub
 	
 	
-	Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 		
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000

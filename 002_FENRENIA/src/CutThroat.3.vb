@@ -8,7 +8,9 @@ Partial Friend Class CutThroat
         If Not namelabel.Focus() Then
             namelabel.TabIndex = 9
         End If
-        My.Forms.ShowAll.Hide()
+        ' Disposed rather than hidden, so the next Show/Edit All Scores lists the scores as they
+        ' are then.
+        My.Forms.ShowAll.Dispose()
         namelabel.Text = ""
         ScoreLabel.Text = ""
         ScoreLabel.BackColor = Color.Transparent
@@ -489,15 +491,16 @@ Partial Friend Class CutThroat
                 ScoreLabel.Text = strSortName(i, 2)
                 score = CInt(Val(strSortName(i, 2)))
                 If mouseButton = 1 Then
-                    ' Columns 2 and 3 of strName move by Increment together with the sorted score.
-                    strName(W * 6 + Playernumber + 1, 3) = Str(Val(strName(W * 6 + Playernumber + 1, 3)) + Increment)
-                    strName(W * 6 + Playernumber + 1, 2) = Str(Val(strName(W * 6 + Playernumber + 1, 2)) + Increment)
+                    ' Columns 2 and 3 of the responder's strName row move by Increment together
+                    ' with the sorted score.
+                    strName(CutNumber, 3) = Str(Val(strName(CutNumber, 3)) + Increment)
+                    strName(CutNumber, 2) = Str(Val(strName(CutNumber, 2)) + Increment)
                     score = score + Increment
                     ScoreLabel.Text = Str(score)
                 End If
                 If mouseButton = 2 Then
-                    strName(W * 6 + Playernumber + 1, 3) = Str(Val(strName(W * 6 + Playernumber + 1, 3)) - Increment)
-                    strName(W * 6 + Playernumber + 1, 2) = Str(Val(strName(W * 6 + Playernumber + 1, 2)) - Increment)
+                    strName(CutNumber, 3) = Str(Val(strName(CutNumber, 3)) - Increment)
+                    strName(CutNumber, 2) = Str(Val(strName(CutNumber, 2)) - Increment)
                     score = score - Increment
                     ScoreLabel.Text = Str(score)
                 End If

@@ -317,9 +317,10 @@ Partial Friend Class LeaderBoard
 
         TimeOut()
 
-        ' k takes 1, 7, 13, 19, 25, 31, 37. After sorting, the rows no longer match the menu
-        ' positions, so each score is placed by matching its team name.
-        For k = 1 To 42 Step 6
+        ' k takes 1, 7, 13, 19, 25, 31, 37, 43, the eight sorted team rows. After sorting, the
+        ' rows no longer match the menu positions, so each score is placed by matching its team
+        ' name.
+        For k = 1 To 43 Step 6
 
             If strSortName(k, 1) = MenuNew.lblTeam_0.Text Then
                 MenuNew.txtScore0.Text = strSortName(k, 2)

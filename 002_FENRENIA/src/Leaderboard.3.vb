@@ -21,7 +21,9 @@ Partial Friend Class LeaderBoard
 
 	'UPGRADE_NOTE: Event ScoreBoard.FormClosing was upgraded to ScoreBoard_FormClosing. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="A9E4979A-37FA-4718-9994-97DD76ED70A7"'
 	Private Sub ScoreBoard_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
+		' Closing the board by hand carries its scores and statistics back as the Set-up Menu
+		' button does.
+		If eventArgs.CloseReason = CloseReason.UserClosing Then Commandsetupmenu_Click_1(Commandsetupmenu, eventArgs)
 		MenuNew.Show()
 		Hide()
 	End Sub
@@ -159,12 +161,12 @@ Partial Friend Class LeaderBoard
 		MenuNew.Show()
 		Exit Sub
 	End Sub
-	Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Commandsetupmenu.MouseMove
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		TextLabel.Text = "Click here to set 'time-out' timer and return to Set-Up Menu."
 	End Sub
-	Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+	Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 		'used to clear the prompts from the tool bar.
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000

@@ -70,10 +70,11 @@ End Sub
     Private Sub btnEraseScores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEraseScores.Click
 
         ' Blanks are written rather than zeros, and Val reads a blank as 0. Column 3 of strName is
-        ' not touched.
+        ' not touched. The 40 players are the strName rows CutThroat's Load reads: 2-6, 8-12, ...
+        ' 44-48, skipping each team's own row.
         For ideer As Integer = 1 To 40
             PC_Consts.strSortName(ideer, 2) = "  "
-            PC_Consts.strName(ideer, 2) = " "
+            PC_Consts.strName(ideer + (ideer - 1) \ 5 + 1, 2) = " "
             tb_(ideer).Text = " "
         Next
         CutThroat.spacekey()
