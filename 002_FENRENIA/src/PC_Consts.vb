@@ -5,12 +5,15 @@
 ''' </summary>
 Module PC_Consts
     Public strName(99, 7) As String
-    Public strStat(48, 8) As String
+    ' Rows 1 to Teams * 6, then a row for each name that joins during the session.
+    Public strStat(99, 8) As String
     Public strSortName(43, 2) As String
     Public SwitchToRowIndex(50, 2) As Integer
     Public TeamPlayerList(10, 2) As Integer
     Public bolTeams(7) As Boolean
-    Public WhoseWho(8) As Integer
+    ' Written at 1 to the number of modules; read up to InterfaceCount, which IDMods raises on
+    ' every open for every module so far (36 for 8 modules).
+    Public WhoseWho(36) As Integer
     Public dev(8) As Integer
     ' 1 time expired, 2 match over, 3 to 10 team 1 to 8 buzz-in.
     Public Sound(11) As String
