@@ -1275,7 +1275,8 @@ Friend Class MainForm
             If redbox > 1 Then
                 ' With more than one button down, start at a random slot from 1 to 5 and take the
                 ' first flagged slot going round. Slots 6 to 10 wrap back to 1 to 5. Example:
-                ' AutoPlayer 4 checks slots 4, 5, 1, 2 and 3.
+                ' AutoPlayer 4 checks slots 4, 5, 1, 2 and 3. Slot 1 is player 5 and slots 2 to 5 are
+                ' players 1 to 4.
                 AutoPlayer = CShort(CType(Int(Rnd() * 5) + 1, Single))
                 For RedFlag = (AutoPlayer) To (AutoPlayer + 5)
                     RedFlags = RedFlag
@@ -1284,7 +1285,7 @@ Friend Class MainForm
                         Exit For
                     End If
                 Next
-                Playernumber = RedFlags - 1
+                Playernumber = (RedFlags + 3) Mod 5 + 1
             End If
         End If
         If nModel = 272 Or nModel = 901 Then 'Second Bunker Inquisitor-4 space unit
@@ -1365,8 +1366,8 @@ Friend Class MainForm
         End If
         ' Each hit goes into row HitCounter of TeamPlayerList, with the player in column 1 and the
         ' team in column 2. When rows 0 and 1 hold different teams, the label showing the second
-        ' team's name turns yellow. That name is at strName(W * 6 + 1, 1); for example, team 2
-        ' uses row 13.
+        ' team's name turns yellow on the classic board in use. That name is at
+        ' strName(W * 6 + 1, 1); for example, team 2 uses row 13.
         If SecondResponderFlag Then
             TeamPlayerList(HitCounter, 1) = Playernumber
             TeamPlayerList(HitCounter, 2) = W
@@ -1374,10 +1375,13 @@ Friend Class MainForm
 
             If TeamPlayerList(0, 2) <> TeamPlayerList(1, 2) Then
                 W = TeamPlayerList(1, 2)
-                If ScoreBoard.Labelalpha.Text = strName((W * 6) + 1, 1) Then ScoreBoard.Labelalpha.BackColor = System.Drawing.Color.Yellow
-                If ScoreBoard.LabelBeta.Text = strName((W * 6) + 1, 1) Then ScoreBoard.LabelBeta.BackColor = System.Drawing.Color.Yellow
-                If ScoreBoard.LabelGamma.Text = strName((W * 6) + 1, 1) Then ScoreBoard.LabelGamma.BackColor = System.Drawing.Color.Yellow
+                Dim Board As Object = If(ScoreBoardFlag = 4, CObj(ScoreboardNew), ScoreBoard)
+                If Board.Labelalpha.Text = strName((W * 6) + 1, 1) Then Board.Labelalpha.BackColor = System.Drawing.Color.Yellow
+                If Board.LabelBeta.Text = strName((W * 6) + 1, 1) Then Board.LabelBeta.BackColor = System.Drawing.Color.Yellow
+                If Board.LabelGamma.Text = strName((W * 6) + 1, 1) Then Board.LabelGamma.BackColor = System.Drawing.Color.Yellow
             End If
+            ' The board still shows the first responder, so the score clicks go to that player.
+            W = TeamPlayerList(0, 2) : Playernumber = TeamPlayerList(0, 1)
 
 
         End If

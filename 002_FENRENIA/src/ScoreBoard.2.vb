@@ -24,7 +24,11 @@ Partial Friend Class ScoreBoard
 
     End Sub
     Private Sub ScoreBoard_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' The menu is shown before this window hides. Closing is not cancelled here.
+        ' The menu is shown before this window hides. Closing is not cancelled here, so the
+        ' scores go back to the menu's score boxes, which the next Load reads.
+        MenuNew.txtScore0.Text = ascorelabel.Text
+        MenuNew.txtScore1.Text = bscorelabel.Text
+        MenuNew.txtScore2.Text = gscorelabel.Text
         MenuNew.Show()
         Me.Hide()
     End Sub
@@ -349,13 +353,13 @@ FindTeams:
 
 
     End Sub
-    Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Commandsetupmenu.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         TextLabel.Text = "Click here to set 'time-out' timer and return to Set-Up Menu."
     End Sub
-    Private Sub ScoreBoard_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub ScoreBoard_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
@@ -391,78 +395,80 @@ FindTeams:
 
         TextLabel.Text = "Left click increments score if highlighted.  Right click decrements score if highlighted"
     End Sub
-    Private Sub Labelalpha_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Labelalpha_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Labelalpha.MouseDown
 
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        ' The back colour -2147483633 is the unhighlighted state. A left click on an unhighlighted
+        ' The system Control colour is the unhighlighted state. A left click on an unhighlighted
         ' name marks it. Any other click, including a right click, restores the default, so a
         ' right click also clears the ineligible mark.
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(Labelalpha.BackColor) = -2147483633 Then
+        If Button = 1 And Labelalpha.BackColor = System.Drawing.SystemColors.Control Then
             Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(33023)
         Else
-            Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            Labelalpha.BackColor = System.Drawing.SystemColors.Control
         End If
 
         ' The score highlight follows the same rule with the right button. A left click on the
         ' name therefore clears any score highlight.
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(ascorelabel.BackColor) = -2147483633 Then
+        If Button = 2 And ascorelabel.BackColor = System.Drawing.SystemColors.Control Then
             ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(65280)
         Else
-            ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            ascorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
 
     End Sub
-    Private Sub Labelalpha_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Labelalpha_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Labelalpha.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
 
         TextLabel.Text = "Left click makes this team ineligible.  Right click to edit this team's score"
     End Sub
-    Private Sub LabelBeta_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    ' Despite its name, this handler serves LabelGamma: it marks LabelGamma and gscorelabel.
+    Private Sub LabelBeta_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelGamma.MouseDown
 
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(LabelGamma.BackColor) = -2147483633 Then
+        If Button = 1 And LabelGamma.BackColor = System.Drawing.SystemColors.Control Then
             LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(33023)
         Else
-            LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            LabelGamma.BackColor = System.Drawing.SystemColors.Control
         End If
 
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(gscorelabel.BackColor) = -2147483633 Then
+        If Button = 2 And gscorelabel.BackColor = System.Drawing.SystemColors.Control Then
             gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(65280)
         Else
-            gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            gscorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
 
     End Sub
-    Private Sub LabelBeta_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelBeta_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelBeta.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         TextLabel.Text = "Left click makes this team ineligible.  Right click to edit this team's score"
     End Sub
-    Private Sub LabelGamma_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    ' Despite its name, this handler serves LabelBeta: it marks LabelBeta and bscorelabel.
+    Private Sub LabelGamma_MouseDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelBeta.MouseDown
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(LabelBeta.BackColor) = -2147483633 Then
+        If Button = 1 And LabelBeta.BackColor = System.Drawing.SystemColors.Control Then
             LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(33023)
         Else
-            LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            LabelBeta.BackColor = System.Drawing.SystemColors.Control
         End If
 
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(bscorelabel.BackColor) = -2147483633 Then
+        If Button = 2 And bscorelabel.BackColor = System.Drawing.SystemColors.Control Then
             bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(65280)
         Else
-            bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+            bscorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
 
     End Sub
-    Private Sub LabelGamma_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelGamma_MouseMove(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelGamma.MouseMove
 
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000

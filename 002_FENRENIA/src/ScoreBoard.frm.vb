@@ -8,14 +8,13 @@ Partial Friend Class ScoreBoard
 		If Button = 1 Then
 			namelabel.Text = ""
 			Labelteam.Text = ""
-			' &H8000000F is the OLE system button-face colour, which restores the default label
-			' background.
-			ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+			' The system button-face colour (Control) restores the default label background.
+			ascorelabel.BackColor = System.Drawing.SystemColors.Control
+			gscorelabel.BackColor = System.Drawing.SystemColors.Control
+			bscorelabel.BackColor = System.Drawing.SystemColors.Control
+			Labelalpha.BackColor = System.Drawing.SystemColors.Control
+			LabelGamma.BackColor = System.Drawing.SystemColors.Control
+			LabelBeta.BackColor = System.Drawing.SystemColors.Control
 			timerlabel.Text = ""
 			Labeltimerstate.Text = ""
 			ResponseTimer.Enabled = False
@@ -48,9 +47,9 @@ Partial Friend Class ScoreBoard
 			End If
 			namelabel.Text = ""
 			Labelteam.Text = ""
-			ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-			bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+			ascorelabel.BackColor = System.Drawing.SystemColors.Control
+			gscorelabel.BackColor = System.Drawing.SystemColors.Control
+			bscorelabel.BackColor = System.Drawing.SystemColors.Control
 			timerlabel.Text = ""
 			Labeltimerstate.Text = ""
 			ResponseTimer.Enabled = False
@@ -215,12 +214,12 @@ Partial Friend Class ScoreBoard
     Sub SpaceKey()
         namelabel.Text = ""
         Labelteam.Text = ""
-        ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        ascorelabel.BackColor = System.Drawing.SystemColors.Control
+        gscorelabel.BackColor = System.Drawing.SystemColors.Control
+        bscorelabel.BackColor = System.Drawing.SystemColors.Control
+        Labelalpha.BackColor = System.Drawing.SystemColors.Control
+        LabelGamma.BackColor = System.Drawing.SystemColors.Control
+        LabelBeta.BackColor = System.Drawing.SystemColors.Control
         timerlabel.Text = ""
         Labeltimerstate.Text = ""
         ResponseTimer.Enabled = False
@@ -241,6 +240,9 @@ Partial Friend Class ScoreBoard
             WebBrowser1.Visible = False
         End If
 
+        ' As on a left click on the name, the second-responder list starts again.
+        HitCounter = 0
+        TeamPlayerList(1, 2) = 8
         MainForm.ClearArm()
         ' A buzz held back while the board was busy is replayed here. This must come after the
         ' name label is cleared above, or the buzz handler would drop it.
@@ -437,8 +439,8 @@ Partial Friend Class ScoreBoard
         If timerlabel.Text <> "" Then
             ' Each team spans 6 rows of strName. Row W*6+1 holds the team name, compared above,
             ' and the player rows follow it.
-            strName(W * 6 + playernumber + 1, 2) = Val(strName(W * 6 + playernumber + 1, 2)) + 1
-            strName(W + 1, 5) = Val(strName(W + 1, 5)) + _
+            strName(W * 6 + playernumber + 1, 4) = Val(strName(W * 6 + playernumber + 1, 4)) + 1
+            strName(W * 6 + playernumber + 1, 5) = Val(strName(W * 6 + playernumber + 1, 5)) + _
           Val(MenuNew._Texttimer_7.Text) - Val(timerlabel.Text)
         Else
             strName(W * 6 + playernumber + 1, 6) = Str(Val(strName(W * 6 + playernumber + 1, 6)) + 1)

@@ -23,9 +23,13 @@ Partial Public Class ScoreboardNew
         Label20.Text = TU_3a
     End Sub
     ''' <summary>
-    ''' Brings the setup menu back whenever this window is closed.
+    ''' Brings the setup menu back whenever this window is closed, with the scores in the menu's
+    ''' score boxes, which the next Load reads.
     ''' </summary>
     Private Sub ScoreBoard_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        MenuNew.txtScore0.Text = ascorelabel.Text
+        MenuNew.txtScore1.Text = bscorelabel.Text
+        MenuNew.txtScore2.Text = gscorelabel.Text
         MenuNew.Show()
         Me.Hide()
     End Sub
@@ -309,12 +313,12 @@ Partial Public Class ScoreboardNew
         End If
         MenuNew.Show()
     End Sub
-    Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Commandsetupmenu_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Commandsetupmenu.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = "Click here to set 'time-out' timer and return to Set-Up Menu."
     End Sub
-    Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub ScoreBoard_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = ""
@@ -343,7 +347,7 @@ Partial Public Class ScoreboardNew
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = "Left click increments score if highlighted.  Right click decrements score if highlighted"
     End Sub
-    Private Sub Labelalpha_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Labelalpha_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Labelalpha.MouseDown
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
@@ -351,62 +355,64 @@ Partial Public Class ScoreboardNew
         ' (ineligible). A right click toggles the score label between normal and green (editable).
         ' Each If falls to its Else for the other button, so a left click also resets the score
         ' highlight, and a right click resets the ineligible mark.
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(Labelalpha.BackColor) = &H8000000F Then
+        If Button = 1 And Labelalpha.BackColor = System.Drawing.SystemColors.Control Then
             Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF&)
         Else
-            Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            Labelalpha.BackColor = System.Drawing.SystemColors.Control
         End If
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(ascorelabel.BackColor) = &H8000000F Then
+        If Button = 2 And ascorelabel.BackColor = System.Drawing.SystemColors.Control Then
             ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00&)
         Else
-            ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            ascorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
     End Sub
-    Private Sub Labelalpha_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub Labelalpha_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Labelalpha.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = "Left click makes this team ineligible.  Right click to edit this team's score"
     End Sub
-    Private Sub LabelBeta_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    ' Despite its name, this handler serves LabelGamma: it marks LabelGamma and gscorelabel.
+    Private Sub LabelBeta_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelGamma.MouseDown
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         ' Same toggle pattern: a press of one button resets the other highlight to the normal
         ' colour.
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(LabelGamma.BackColor) = &H8000000F Then
+        If Button = 1 And LabelGamma.BackColor = System.Drawing.SystemColors.Control Then
             LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF&)
         Else
-            LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            LabelGamma.BackColor = System.Drawing.SystemColors.Control
         End If
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(gscorelabel.BackColor) = &H8000000F Then
+        If Button = 2 And gscorelabel.BackColor = System.Drawing.SystemColors.Control Then
             gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00&)
         Else
-            gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            gscorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
     End Sub
-    Private Sub LabelBeta_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelBeta_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelBeta.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = "Left click makes this team ineligible.  Right click to edit this team's score"
     End Sub
-    Private Sub LabelGamma_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    ' Despite its name, this handler serves LabelBeta: it marks LabelBeta and bscorelabel.
+    Private Sub LabelGamma_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelBeta.MouseDown
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         ' Same toggle pattern: a press of one button resets the other highlight to the normal
         ' colour.
-        If Button = 1 And System.Drawing.ColorTranslator.ToOle(LabelBeta.BackColor) = &H8000000F Then
+        If Button = 1 And LabelBeta.BackColor = System.Drawing.SystemColors.Control Then
             LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF&)
         Else
-            LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            LabelBeta.BackColor = System.Drawing.SystemColors.Control
         End If
-        If Button = 2 And System.Drawing.ColorTranslator.ToOle(bscorelabel.BackColor) = &H8000000F Then
+        If Button = 2 And bscorelabel.BackColor = System.Drawing.SystemColors.Control Then
             bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&HFF00&)
         Else
-            bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            bscorelabel.BackColor = System.Drawing.SystemColors.Control
         End If
     End Sub
-    Private Sub LabelGamma_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
+    Private Sub LabelGamma_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles LabelGamma.MouseMove
         Dim Button As Short = eventArgs.Button \ &H100000
         Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         TextLabel.Text = "Left click makes this team ineligible.  Right click to edit this team's score"

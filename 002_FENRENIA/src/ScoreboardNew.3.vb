@@ -16,14 +16,14 @@ Partial Public Class ScoreboardNew
         If Button = MSComctlLib.MouseButtonConstants.vbLeftButton Then
             namelabel.Text = "" 'clear all
             Labelteam.Text = ""
-            ' &H8000000F is an OLE system color (high bit set, index 15, button face), so these
-            ' labels return to the standard control background.
-            ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            ' The system button-face colour (Control) returns these labels to the standard
+            ' control background.
+            ascorelabel.BackColor = System.Drawing.SystemColors.Control
+            gscorelabel.BackColor = System.Drawing.SystemColors.Control
+            bscorelabel.BackColor = System.Drawing.SystemColors.Control
+            Labelalpha.BackColor = System.Drawing.SystemColors.Control
+            LabelGamma.BackColor = System.Drawing.SystemColors.Control
+            LabelBeta.BackColor = System.Drawing.SystemColors.Control
             timerlabel.Text = ""
             Labeltimerstate.Text = ""
             ResponseTimer.Enabled = False
@@ -52,9 +52,9 @@ Partial Public Class ScoreboardNew
             End If
             namelabel.Text = "" 'clear all
             Labelteam.Text = ""
-            ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-            bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+            ascorelabel.BackColor = System.Drawing.SystemColors.Control
+            gscorelabel.BackColor = System.Drawing.SystemColors.Control
+            bscorelabel.BackColor = System.Drawing.SystemColors.Control
             timerlabel.Text = ""
             Labeltimerstate.Text = ""
             ResponseTimer.Enabled = False
@@ -195,12 +195,12 @@ Partial Public Class ScoreboardNew
     Public Sub SpaceKey()
         namelabel.Text = "" 'clear all
         Labelteam.Text = ""
-        ascorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        gscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        bscorelabel.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
-        LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+        ascorelabel.BackColor = System.Drawing.SystemColors.Control
+        gscorelabel.BackColor = System.Drawing.SystemColors.Control
+        bscorelabel.BackColor = System.Drawing.SystemColors.Control
+        Labelalpha.BackColor = System.Drawing.SystemColors.Control
+        LabelGamma.BackColor = System.Drawing.SystemColors.Control
+        LabelBeta.BackColor = System.Drawing.SystemColors.Control
         timerlabel.Text = ""
         Labeltimerstate.Text = ""
         ResponseTimer.Enabled = False
@@ -222,6 +222,9 @@ Partial Public Class ScoreboardNew
             lblQuestion.Visible = False
             WebBrowser1.Visible = False
         End If
+        ' As on a left click on the name, the second-responder list starts again.
+        PC_Consts.HitCounter = 0
+        PC_Consts.TeamPlayerList(1, 2) = 8
         MainForm.ClearArm() 'clear all
 
         If PC_Consts.FlagIt = True Then 'if the player had an arm flag and got the question wrong, need to reset the game from where they were
