@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' The Voice Recorder (Question Tools > Voice Recorder) records a question set through winmm's
@@ -81,10 +80,8 @@ Public Class VoiceRecorderTests
 
         Forms.MenuNew.ComputerModeratorToolStripMenuItem.PerformClick()
         Pump()
-        FileToOpen = Path.Combine(Documents, "VRQLoad", "Info.txt")
-        FileDialogTimer.Start()
+        FileToChoose = Path.Combine(Documents, "VRQLoad", "Info.txt")
         Forms.CompModerator.ListBox1.SelectedIndex = 5
-        FileDialogTimer.Stop()
         Pump()
 
         Assert.True(FENRENIA.PC_Consts.VRFlag)
@@ -93,21 +90,6 @@ Public Class VoiceRecorderTests
         Assert.Equal("Two recorded questions", Messages.Last())
         For Each clip In {"Q1", "A1", "Q2", "A2"}
             Assert.True(File.Exists(FENRENIA.PC_Consts.VRPath & clip & ".wav"), clip)
-        Next
-    End Sub
-
-    ' The loader asks for the set's Info.txt with its own open-file dialog: this answers it.
-    Private Shared FileToOpen As String
-    Private Shared WithEvents FileDialogTimer As New Timer With {.Interval = 50}
-
-    Private Shared Sub FileDialogTimer_Tick(sender As Object, e As EventArgs) Handles FileDialogTimer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "DialogForm" Then
-                Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-                Dim dialog = f.GetType().GetField("owner", flags).GetValue(f)
-                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = FileToOpen
-                CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-            End If
         Next
     End Sub
 End Class
