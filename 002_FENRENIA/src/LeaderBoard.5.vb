@@ -243,6 +243,17 @@ RestartR:
             End If
         Else : 'skip text
         End If
+        ' This is the Science Bowl console's button: it repeats the question btnQuestionSB_Click kept.
+        If SBFlag = True Then
+            If QuestReadFlag = True Then
+                Voice.speak(strRepeat, SpeechInterupt)
+            End If
+            If QuestShowFlag = True Then
+                lblQuestion.BringToFront()
+                lblQuestion.Visible = True
+                lblQuestion.Text = strRepeat
+            End If
+        End If
         Dim InfoString As String
         If VRFlag = False Or CurrentQuestNum = 1 Then Exit Sub
         If VRFlag = True Then GoTo RestartR

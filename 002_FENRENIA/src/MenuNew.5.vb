@@ -293,6 +293,8 @@ Partial Public Class MenuNew
         sString = filestream.ReadLine
         ' A missing or non-numeric count line gives 0.
         Qnum = CInt(Val(sString))
+        ' A newly loaded set is played from Q1.wav on.
+        CurrentQuestNum = 1
         sString = filestream.ReadLine
         MsgBox(sString)
         QuestionFile = CStr(True)

@@ -1,0 +1,278 @@
+Imports System.Reflection
+Imports FENRENIA.PC_Consts
+Imports SpeechLib
+
+''' <summary>
+''' The computer moderator, the computer voice and the text-to-speech editor, through the
+''' program's own forms. The loaders open a file dialog that tests cannot answer, so each test
+''' leaves the shared state as the loader leaves it after reading the test's question file.
+''' </summary>
+Public Class ModeratorTests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "fenrenia-moderator-" & Guid.NewGuid().ToString("N"))).FullName
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(Folder, True)
+    End Sub
+
+    ' The set-up form with Question Tools > Computer Moderator open.
+    Private Function OpenModerator() As FENRENIA.CompModerator
+        Start().DoneBtn.PerformClick()
+        Pump()
+        Forms.MenuNew.ComputerModeratorToolStripMenuItem.PerformClick()
+        Pump()
+        Return Forms.CompModerator
+    End Function
+
+    ' Read Questions and Interrupt Speech ticked as a user clicks them, then Done.
+    Private Sub ReadAndDisplay(moderator As FENRENIA.CompModerator)
+        Click(moderator.cb2)
+        Click(moderator.cbInterupt)
+        moderator.btnDone.PerformClick()
+        Pump()
+    End Sub
+
+    ' Picks the board on the Scoreboards menu, leaves the set-up form with Hide Menu and brings
+    ' the board to the front.
+    Private Function OpenBoard(board As String) As Form
+        Dim menu = Forms.MenuNew
+        Select Case board
+            Case "ScoreboardNew" : menu.ClassicScoreboard9X16ToolStripMenuItem.PerformClick()
+            Case "LeaderBoard" : menu.tsmiLeaderboard.PerformClick()
+            Case "CutThroat" : menu.tsmiCutThroat.PerformClick()
+        End Select
+        menu.btnHideMenu.PerformClick()
+        Pump()
+        Dim shown = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType().Name = board)
+        ' Xvfb has no window manager to activate the board, so Activated is raised as the
+        ' desktop raises it.
+        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(shown, {EventArgs.Empty})
+        Pump()
+        Return shown
+    End Function
+
+    Private Shared Function Find(board As Form, name As String) As Control
+        Return board.Controls.Find(name, True).Single()
+    End Function
+
+    Private Shared Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Pump(50)
+    End Sub
+
+    Private Shared Sub MouseDown(control As Control, button As MouseButtons)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {New MouseEventArgs(button, 1, 5, 5, 0)})
+        Pump(50)
+    End Sub
+
+    ' The file the program last handed to My.Computer.Audio (Mono keeps its player).
+    Private Shared Function Played() As String
+        Dim player = CType(GetType(Microsoft.VisualBasic.Devices.Audio).GetField("m_Player", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(FENRENIA.My.MyProject.Computer.Audio), Media.SoundPlayer)
+        Return If(player Is Nothing, Nothing, Path.GetFileName(player.SoundLocation))
+    End Function
+
+    ' A silent wave file.
+    Private Sub Wave(name As String)
+        Using w As New BinaryWriter(File.Create(Path.Combine(Folder, name)))
+            w.Write(Text.Encoding.ASCII.GetBytes("RIFF")) : w.Write(44) : w.Write(Text.Encoding.ASCII.GetBytes("WAVEfmt "))
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write(Text.Encoding.ASCII.GetBytes("data")) : w.Write(8) : w.Write(New Byte(7) {})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoneNeedsADisplayOptionAndAQuestionSource()
+        Dim moderator = OpenModerator()
+        Click(moderator.cb1)
+        moderator.btnDone.PerformClick()
+        Pump()
+        Assert.True(moderator.Visible)
+        Assert.Equal({"You must select either Display Questions or Read Questions to use the computer as moderator.",
+                      "You must select a question file to continue or click Cancel to exit this option."}, Messages)
+
+        moderator.ListBox1.SelectedIndex = 4
+        Pump()
+        Assert.Contains("Sorry, web streaming of questions is currently unavailable.", Messages)
+
+        TxtFlag = True
+        Click(moderator.cb1)
+        Assert.False(moderator.cbInterupt.Enabled)
+        ReadAndDisplay(moderator)
+        Assert.False(moderator.Visible)
+        Assert.True(QuestShowFlag)
+        Assert.True(QuestReadFlag)
+        Assert.Equal(3, SpeechInterupt)
+    End Sub
+
+    <Fact>
+    Public Sub CancelDropsTheQuestionSource()
+        Dim moderator = OpenModerator()
+        TxtFlag = True
+        SBFlag = True
+        moderator.btnCancel.PerformClick()
+        Pump()
+        Assert.False(moderator.Visible)
+        Assert.False(TxtFlag)
+        Assert.False(SBFlag)
+        Assert.False(moderator.cb1.Checked)
+        Assert.False(Forms.MenuNew.QuestionOptionsToolStripMenuItem.Checked)
+    End Sub
+
+    <Theory>
+    <InlineData("ScoreBoard")>
+    <InlineData("ScoreboardNew")>
+    <InlineData("LeaderBoard")>
+    <InlineData("CutThroat")>
+    Public Sub TextQuestionsAreShownAndSpoken(board As String)
+        Dim moderator = OpenModerator()
+        ' As TXTLoadQuestions leaves a file of question and answer lines.
+        TxtFlag = True
+        txtQuestions(1, 1) = "What is the capital of France?" : txtQuestions(1, 2) = "Paris"
+        txtQuestions(2, 1) = "How many legs has a spider?" : txtQuestions(2, 2) = "Eight"
+        Qnum = 0
+        ReadAndDisplay(moderator)
+        Dim shown = OpenBoard(board)
+        Dim question = Find(shown, "lblQuestion"), answer = Find(shown, "lblAns")
+
+        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        Assert.Equal("What is the capital of France?", question.Text)
+        Assert.True(question.Visible)
+        Assert.Equal("What is the capital of France?", SpVoice.LastSpoken)
+
+        Dim spoken = SpVoice.SpeakCount
+        CType(Find(shown, "btnRptQuestion"), Button).PerformClick()
+        Assert.Equal(spoken + 1, SpVoice.SpeakCount)
+        Assert.Equal("What is the capital of France?", SpVoice.LastSpoken)
+
+        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
+        Assert.Equal("Answer: Paris", question.Text)
+        Assert.Equal("Paris", SpVoice.LastSpoken)
+
+        ' The right button shows the answer to the operator only: nothing is spoken.
+        spoken = SpVoice.SpeakCount
+        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Right)
+        Assert.True(answer.Visible)
+        Assert.Equal("Paris", answer.Text)
+        Assert.Equal(spoken, SpVoice.SpeakCount)
+
+        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        Assert.Equal("How many legs has a spider?", question.Text)
+        Assert.False(answer.Visible)
+    End Sub
+
+    <Theory>
+    <InlineData("ScoreBoard")>
+    <InlineData("ScoreboardNew")>
+    <InlineData("LeaderBoard")>
+    <InlineData("CutThroat")>
+    Public Sub VoiceRecordedQuestionsPlayTheirClips(board As String)
+        For Each clip In {"Q1.wav", "A1.wav", "Q2.wav", "A2.wav"}
+            Wave(clip)
+        Next
+        OpenModerator()
+        ' As VRQuestions leaves an Info.txt of two questions in this folder.
+        VRFlag = True
+        VRPath = Folder & Path.DirectorySeparatorChar
+        Qnum = 2
+        CurrentQuestNum = 1
+        Forms.CompModerator.Close()
+        Dim shown = OpenBoard(board)
+        Assert.True(Find(shown, "gbQuestTools").Visible)
+
+        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        Assert.Equal("Q1.wav", Played())
+        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
+        Assert.Equal("A1.wav", Played())
+        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        Assert.Equal("Q2.wav", Played())
+        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
+        CType(Find(shown, "btnRptQuestion"), Button).PerformClick()
+        Assert.Equal("Q2.wav", Played())
+
+        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        Pump()
+        Assert.Contains("End of questions", Messages)
+    End Sub
+
+    <Theory>
+    <InlineData("ScoreBoard")>
+    <InlineData("ScoreboardNew")>
+    <InlineData("LeaderBoard")>
+    <InlineData("CutThroat")>
+    Public Sub ScienceBowlConsoleAsksRepeatsAnswersAndSolves(board As String)
+        Dim moderator = OpenModerator()
+        ' As SBLoadQuestions leaves SBround1.txt of this folder: its lines, then the end markers.
+        Dim lines = {"SBround1 Science Bowl", "TOSS-UP", "1) PHYSICS What is the unit of force?", "ANSWER: NEWTON", "BONUS",
+                     "2) BIOLOGY What organelle makes ATP?", "cell.png", "ANSWER: MITOCHONDRION", "(Solution: the cell's power plant)", "mito.png",
+                     Nothing, "EOF", "EOF", "EOF"}
+        For i = 0 To lines.Length - 1
+            SBTextLine(i + 1) = lines(i)
+        Next
+        SBFlag = True
+        pngDirectory = Folder & Path.DirectorySeparatorChar
+        sbTxtFile = "SBround1"
+        Qnum = 0
+        ReadAndDisplay(moderator)
+        Dim shown = OpenBoard(board)
+        Assert.True(Find(shown, "gbScienceBowl").Visible)
+        Dim question = Find(shown, "lblQuestion"), picture = Find(shown, "WebBrowser1"), solution = CType(Find(shown, "btnSolution"), Button)
+        Dim nextQuestion = CType(Find(shown, "btnQuestionSB"), Button)
+
+        nextQuestion.PerformClick()
+        Assert.EndsWith("1) PHYSICS What is the unit of force?", question.Text)
+        Assert.EndsWith("1) PHYSICS What is the unit of force?", SpVoice.LastSpoken)
+        Assert.False(picture.Visible)
+        Assert.False(solution.Visible)
+
+        Dim spoken = SpVoice.SpeakCount
+        CType(Find(shown, "btnRepeatSB"), Button).PerformClick()
+        Assert.Equal(spoken + 1, SpVoice.SpeakCount)
+        Assert.EndsWith("1) PHYSICS What is the unit of force?", SpVoice.LastSpoken)
+
+        MouseDown(Find(shown, "btnAnsSB"), MouseButtons.Left)
+        Assert.Equal("ANSWER: NEWTON", question.Text)
+        Assert.Equal("ANSWER: NEWTON", SpVoice.LastSpoken)
+
+        nextQuestion.PerformClick()
+        Assert.EndsWith("2) BIOLOGY What organelle makes ATP?", question.Text)
+        Assert.True(picture.Visible)
+        Assert.True(solution.Visible)
+        solution.PerformClick()
+        Assert.Equal("(Solution: the cell's power plant)", question.Text)
+        Assert.Equal("(Solution: the cell's power plant)", SpVoice.LastSpoken)
+        MouseDown(Find(shown, "btnAnsSB"), MouseButtons.Left)
+        Assert.Equal("ANSWER: MITOCHONDRION", question.Text)
+
+        nextQuestion.PerformClick()
+        Pump()
+        Assert.Contains("End of question Set", Messages)
+    End Sub
+
+    <Theory>
+    <InlineData("ScoreBoard")>
+    <InlineData("ScoreboardNew")>
+    <InlineData("LeaderBoard")>
+    <InlineData("CutThroat")>
+    Public Sub SpotterSpeaksTheTeamAndPlayerOfABuzz(board As String)
+        Start().DoneBtn.PerformClick()
+        Pump()
+        Forms.MenuNew.ComputerVoiceSpotterToolStripMenuItem.PerformClick()
+        Dim shown = OpenBoard(board)
+        MouseDown(Find(shown, "namelabel"), MouseButtons.Left)
+        Press(2, &HDB)
+        Assert.Equal("Seven", Find(shown, "namelabel").Text)
+        Assert.Equal("Team 2      Seven", SpVoice.LastSpoken)
+    End Sub
+
+    <Fact>
+    Public Sub TextToSpeechEditorSpeaksTheTypedText()
+        Start().DoneBtn.PerformClick()
+        Pump()
+        Forms.MenuNew.TextToSpeechEditorToolStripMenuItem.PerformClick()
+        Pump()
+        Forms.Text2Speech.TextBox1.Text = "Welcome to the final round"
+        Forms.Text2Speech.btnSpeak.PerformClick()
+        Assert.Equal("Welcome to the final round", SpVoice.LastSpoken)
+    End Sub
+End Class
