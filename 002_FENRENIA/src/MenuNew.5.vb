@@ -293,7 +293,7 @@ Partial Public Class MenuNew
         sString = filestream.ReadLine
         ' A missing or non-numeric count line gives 0.
         Qnum = CInt(Val(sString))
-        ' The boards play Q<CurrentQuestNum>.wav next; 1 means no question of the set played yet.
+        ' A newly loaded set is played from Q1.wav on.
         CurrentQuestNum = 1
         sString = filestream.ReadLine
         MsgBox(sString)
