@@ -33,38 +33,16 @@ Public Class ModeratorTests
         Pump()
     End Sub
 
-    ' Picks the board on the Scoreboards menu, leaves the set-up form with Hide Menu and brings
-    ' the board to the front.
+    ' Picks the board on the Scoreboards menu and goes to the play screen.
     Private Function OpenBoard(board As String) As Form
         Dim menu = Forms.MenuNew
         Select Case board
-            Case "ScoreboardNew" : menu.ClassicScoreboard9X16ToolStripMenuItem.PerformClick()
-            Case "LeaderBoard" : menu.tsmiLeaderboard.PerformClick()
-            Case "CutThroat" : menu.tsmiCutThroat.PerformClick()
+            Case "ScoreboardNew" : Return GoToPlay(menu.ClassicScoreboard9X16ToolStripMenuItem)
+            Case "LeaderBoard" : Return GoToPlay(menu.tsmiLeaderboard)
+            Case "CutThroat" : Return GoToPlay(menu.tsmiCutThroat)
+            Case Else : Return GoToPlay()
         End Select
-        menu.btnHideMenu.PerformClick()
-        Pump()
-        Dim shown = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType().Name = board)
-        ' Xvfb has no window manager to activate the board, so Activated is raised as the
-        ' desktop raises it.
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(shown, {EventArgs.Empty})
-        Pump()
-        Return shown
     End Function
-
-    Private Shared Function Find(board As Form, name As String) As Control
-        Return board.Controls.Find(name, True).Single()
-    End Function
-
-    Private Shared Sub Click(control As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
-        Pump(50)
-    End Sub
-
-    Private Shared Sub MouseDown(control As Control, button As MouseButtons)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {New MouseEventArgs(button, 1, 5, 5, 0)})
-        Pump(50)
-    End Sub
 
     ' The file the program last handed to My.Computer.Audio (Mono keeps its player).
     Private Shared Function Played() As String
@@ -133,30 +111,30 @@ Public Class ModeratorTests
         Qnum = 0
         ReadAndDisplay(moderator)
         Dim shown = OpenBoard(board)
-        Dim question = Find(shown, "lblQuestion"), answer = Find(shown, "lblAns")
+        Dim question = Part(shown, "lblQuestion"), answer = Part(shown, "lblAns")
 
-        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Assert.Equal("What is the capital of France?", question.Text)
         Assert.True(question.Visible)
         Assert.Equal("What is the capital of France?", SpVoice.LastSpoken)
 
         Dim spoken = SpVoice.SpeakCount
-        CType(Find(shown, "btnRptQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnRptQuestion"), Button).PerformClick()
         Assert.Equal(spoken + 1, SpVoice.SpeakCount)
         Assert.Equal("What is the capital of France?", SpVoice.LastSpoken)
 
-        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
+        MouseDown(Part(shown, "btnAnswer"), MouseButtons.Left)
         Assert.Equal("Answer: Paris", question.Text)
         Assert.Equal("Paris", SpVoice.LastSpoken)
 
         ' The right button shows the answer to the operator only: nothing is spoken.
         spoken = SpVoice.SpeakCount
-        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Right)
+        MouseDown(Part(shown, "btnAnswer"), MouseButtons.Right)
         Assert.True(answer.Visible)
         Assert.Equal("Paris", answer.Text)
         Assert.Equal(spoken, SpVoice.SpeakCount)
 
-        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Assert.Equal("How many legs has a spider?", question.Text)
         Assert.False(answer.Visible)
     End Sub
@@ -178,19 +156,19 @@ Public Class ModeratorTests
         CurrentQuestNum = 1
         Forms.CompModerator.Close()
         Dim shown = OpenBoard(board)
-        Assert.True(Find(shown, "gbQuestTools").Visible)
+        Assert.True(Part(shown, "gbQuestTools").Visible)
 
-        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Assert.Equal("Q1.wav", Played())
-        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
+        MouseDown(Part(shown, "btnAnswer"), MouseButtons.Left)
         Assert.Equal("A1.wav", Played())
-        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Assert.Equal("Q2.wav", Played())
-        MouseDown(Find(shown, "btnAnswer"), MouseButtons.Left)
-        CType(Find(shown, "btnRptQuestion"), Button).PerformClick()
+        MouseDown(Part(shown, "btnAnswer"), MouseButtons.Left)
+        CType(Part(shown, "btnRptQuestion"), Button).PerformClick()
         Assert.Equal("Q2.wav", Played())
 
-        CType(Find(shown, "btnAskQuestion"), Button).PerformClick()
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Pump()
         Assert.Contains("End of questions", Messages)
     End Sub
@@ -215,9 +193,9 @@ Public Class ModeratorTests
         Qnum = 0
         ReadAndDisplay(moderator)
         Dim shown = OpenBoard(board)
-        Assert.True(Find(shown, "gbScienceBowl").Visible)
-        Dim question = Find(shown, "lblQuestion"), picture = Find(shown, "WebBrowser1"), solution = CType(Find(shown, "btnSolution"), Button)
-        Dim nextQuestion = CType(Find(shown, "btnQuestionSB"), Button)
+        Assert.True(Part(shown, "gbScienceBowl").Visible)
+        Dim question = Part(shown, "lblQuestion"), picture = Part(shown, "WebBrowser1"), solution = CType(Part(shown, "btnSolution"), Button)
+        Dim nextQuestion = CType(Part(shown, "btnQuestionSB"), Button)
 
         nextQuestion.PerformClick()
         Assert.EndsWith("1) PHYSICS What is the unit of force?", question.Text)
@@ -226,11 +204,11 @@ Public Class ModeratorTests
         Assert.False(solution.Visible)
 
         Dim spoken = SpVoice.SpeakCount
-        CType(Find(shown, "btnRepeatSB"), Button).PerformClick()
+        CType(Part(shown, "btnRepeatSB"), Button).PerformClick()
         Assert.Equal(spoken + 1, SpVoice.SpeakCount)
         Assert.EndsWith("1) PHYSICS What is the unit of force?", SpVoice.LastSpoken)
 
-        MouseDown(Find(shown, "btnAnsSB"), MouseButtons.Left)
+        MouseDown(Part(shown, "btnAnsSB"), MouseButtons.Left)
         Assert.Equal("ANSWER: NEWTON", question.Text)
         Assert.Equal("ANSWER: NEWTON", SpVoice.LastSpoken)
 
@@ -241,7 +219,7 @@ Public Class ModeratorTests
         solution.PerformClick()
         Assert.Equal("(Solution: the cell's power plant)", question.Text)
         Assert.Equal("(Solution: the cell's power plant)", SpVoice.LastSpoken)
-        MouseDown(Find(shown, "btnAnsSB"), MouseButtons.Left)
+        MouseDown(Part(shown, "btnAnsSB"), MouseButtons.Left)
         Assert.Equal("ANSWER: MITOCHONDRION", question.Text)
 
         nextQuestion.PerformClick()
@@ -259,9 +237,9 @@ Public Class ModeratorTests
         Pump()
         Forms.MenuNew.ComputerVoiceSpotterToolStripMenuItem.PerformClick()
         Dim shown = OpenBoard(board)
-        MouseDown(Find(shown, "namelabel"), MouseButtons.Left)
+        MouseDown(Part(shown, "namelabel"), MouseButtons.Left)
         Press(2, &HDB)
-        Assert.Equal("Seven", Find(shown, "namelabel").Text)
+        Assert.Equal("Seven", Part(shown, "namelabel").Text)
         Assert.Equal("Team 2      Seven", SpVoice.LastSpoken)
     End Sub
 

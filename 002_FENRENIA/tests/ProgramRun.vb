@@ -69,6 +69,62 @@ Module ProgramRun
         Pump(200)
     End Sub
 
+    ''' <summary>
+    ''' Goes from the set-up form to the play screen with the board chosen there (choice, when
+    ''' given, is clicked first) and activates the board, as a desktop does when a window opens:
+    ''' Xvfb has no window manager to do it.
+    ''' </summary>
+    Public Function GoToPlay(Optional choice As ToolStripMenuItem = Nothing) As Form
+        If choice IsNot Nothing Then choice.PerformClick()
+        Forms.MenuNew.btnHideMenu.PerformClick()
+        Pump()
+        Dim board As Form
+        Select Case FENRENIA.PC_Consts.ScoreBoardFlag
+            Case 2 : board = Forms.LeaderBoard
+            Case 3 : board = Forms.CutThroat
+            Case 4 : board = Forms.ScoreboardNew
+            Case Else : board = Forms.ScoreBoard
+        End Select
+        Activate(board)
+        Return board
+    End Function
+
+    ''' <summary>The form activated, as a desktop does when it comes to the front.</summary>
+    Public Sub Activate(form As Form)
+        Raise(form, "OnActivated", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>A mouse button pressed on a control.</summary>
+    Public Sub MouseDown(target As Control, Optional button As MouseButtons = MouseButtons.Left)
+        Raise(target, "OnMouseDown", New MouseEventArgs(button, 1, 5, 5, 0))
+    End Sub
+
+    ''' <summary>A click on a control.</summary>
+    Public Sub Click(target As Control)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The mouse moved over a control (or a form).</summary>
+    Public Sub MouseMove(target As Control)
+        Raise(target, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+    End Sub
+
+    ''' <summary>A key pressed while the control has the focus.</summary>
+    Public Sub KeyDown(target As Control, keyCode As Keys)
+        Raise(target, "OnKeyDown", New KeyEventArgs(keyCode))
+    End Sub
+
+    ''' <summary>A control of a form by name, for the controls the forms keep Friend.</summary>
+    Public Function Part(form As Form, name As String) As Control
+        Return form.Controls.Find(name, True).Single()
+    End Function
+
+    ' Raises the event as the control's own input does, then lets the forms handle it.
+    Private Sub Raise(target As Control, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+        Pump(30)
+    End Sub
+
     Private Sub DialogTimer_Tick(sender As Object, e As EventArgs) Handles DialogTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name.Contains("MessageBox") Then

@@ -1,15 +1,9 @@
-Imports System.Reflection
-
 Public Class SetUpFormTests
     Private Shared Function OpenSetUp(Optional model As Integer = 4097) As FENRENIA.MenuNew
         Start(model).DoneBtn.PerformClick()
         Pump()
         Return Forms.MenuNew
     End Function
-
-    Private Shared Sub KeyDown(box As TextBox, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {New KeyEventArgs(key)})
-    End Sub
 
     <Fact>
     Public Sub SavedSetUpFileOpensAgain()
