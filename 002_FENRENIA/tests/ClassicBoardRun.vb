@@ -11,9 +11,7 @@ Module ClassicBoardRun
     ''' control names.
     ''' </summary>
     Public Function OpenBoard(nineBySixteen As Boolean, Optional setUp As Action(Of FENRENIA.MenuNew) = Nothing) As Object
-        Dim main = Start()
-        main.DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp()
         If nineBySixteen Then Forms.MenuNew.ClassicScoreboard9X16ToolStripMenuItem.PerformClick()
         If setUp IsNot Nothing Then setUp(Forms.MenuNew)
         Return GoToPlay()

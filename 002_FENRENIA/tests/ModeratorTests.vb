@@ -18,8 +18,7 @@ Public Class ModeratorTests
 
     ' The set-up form with Question Tools > Computer Moderator open.
     Private Function OpenModerator() As FENRENIA.CompModerator
-        Start().DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp()
         Forms.MenuNew.ComputerModeratorToolStripMenuItem.PerformClick()
         Pump()
         Return Forms.CompModerator
@@ -233,8 +232,7 @@ Public Class ModeratorTests
     <InlineData("LeaderBoard")>
     <InlineData("CutThroat")>
     Public Sub SpotterSpeaksTheTeamAndPlayerOfABuzz(board As String)
-        Start().DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp()
         Forms.MenuNew.ComputerVoiceSpotterToolStripMenuItem.PerformClick()
         Dim shown = OpenBoard(board)
         MouseDown(Part(shown, "namelabel"), MouseButtons.Left)
@@ -245,8 +243,7 @@ Public Class ModeratorTests
 
     <Fact>
     Public Sub TextToSpeechEditorSpeaksTheTypedText()
-        Start().DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp()
         Forms.MenuNew.TextToSpeechEditorToolStripMenuItem.PerformClick()
         Pump()
         Forms.Text2Speech.TextBox1.Text = "Welcome to the final round"

@@ -54,6 +54,13 @@ Module ProgramRun
         Return Forms.MainForm
     End Function
 
+    ''' <summary>A fresh start, then the title screen's Done: the set-up form.</summary>
+    Public Function OpenSetUp(Optional model As Integer = 4097, Optional modules As Integer = 2) As FENRENIA.MenuNew
+        Start(model, modules).DoneBtn.PerformClick()
+        Pump()
+        Return Forms.MenuNew
+    End Function
+
     ''' <summary>Lets the forms handle their pending events and timers for the given time.</summary>
     Public Sub Pump(Optional milliseconds As Integer = 100)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)

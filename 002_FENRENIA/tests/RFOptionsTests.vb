@@ -1,9 +1,7 @@
 Public Class RFOptionsTests
     <Fact>
     Public Sub EnteredChannelIsSentToTheReceiver()
-        Start(712, 1).DoneBtn.PerformClick()
-        Pump()
-        Dim menu = Forms.MenuNew
+        Dim menu = OpenSetUp(712, 1)
         menu.ChangeChannelToolStripMenuItem.PerformClick()
         Pump()
         Assert.True(Forms.ChangeChannel.Visible)

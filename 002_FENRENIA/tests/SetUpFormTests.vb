@@ -1,10 +1,4 @@
 Public Class SetUpFormTests
-    Private Shared Function OpenSetUp(Optional model As Integer = 4097) As FENRENIA.MenuNew
-        Start(model).DoneBtn.PerformClick()
-        Pump()
-        Return Forms.MenuNew
-    End Function
-
     <Fact>
     Public Sub SavedSetUpFileOpensAgain()
         Dim menu = OpenSetUp()

@@ -9,8 +9,7 @@ Friend Module SortedBoardsRun
     ''' board's menu item and goes to the play screen (GoToPlay activates the board).
     ''' </summary>
     Public Function OpenSortedBoard(Of T As Form)(pick As Func(Of FENRENIA.MenuNew, ToolStripMenuItem), Optional setUp As Action(Of FENRENIA.MenuNew) = Nothing, Optional modules As Integer = 2) As T
-        Start(modules:=modules).DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp(modules:=modules)
         If setUp IsNot Nothing Then setUp(Forms.MenuNew)
         Return CType(GoToPlay(pick(Forms.MenuNew)), T)
     End Function

@@ -8,8 +8,7 @@ Public Class VoiceRecorderTests
 
     ''' <summary>The set-up form's Question Tools > Voice Recorder, with the set's folder made.</summary>
     Private Shared Function OpenRecorder(folder As String) As FENRENIA.VoiceRecorder
-        Start().DoneBtn.PerformClick()
-        Pump()
+        OpenSetUp()
         Forms.MenuNew.VoiceRecorderToolStripMenuItem.PerformClick()
         Pump()
         Dim recorder = Forms.VoiceRecorder
