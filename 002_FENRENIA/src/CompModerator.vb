@@ -27,6 +27,7 @@ Public Class CompModerator
             PPTFlag = False
             TxtFlag = True
             SBFlag = False
+            VRFlag = False
             MenuNew.QQQLoadQuestions()
         End If
 

@@ -711,6 +711,7 @@ Partial Class CutThroat
         Me.lblQuestion.Name = "lblQuestion"
         Me.lblQuestion.Size = New System.Drawing.Size(130, 44)
         Me.lblQuestion.TabIndex = 56
+        Me.lblQuestion.UseCompatibleTextRendering = True
         Me.lblQuestion.Text = "Label7"
         Me.lblQuestion.Visible = False
         '

@@ -740,6 +740,7 @@ Partial Class LeaderBoard
         Me.lblQuestion.Name = "lblQuestion"
         Me.lblQuestion.Size = New System.Drawing.Size(118, 44)
         Me.lblQuestion.TabIndex = 53
+        Me.lblQuestion.UseCompatibleTextRendering = True
         Me.lblQuestion.Text = "Quest"
         Me.lblQuestion.Visible = False
         '

@@ -213,7 +213,8 @@ Partial Public Class MenuNew
                         _Text_29.Enabled = True
 
                     Case 64 'team six players
-                        _Text_31.Enabled = True : lblTeam_5.Visible = True : txtScore5.Visible = True
+                        _Text_30.Enabled = True : lblTeam_5.Visible = True : txtScore5.Visible = True
+                        _Text_31.Enabled = True
                         _Text_32.Enabled = True
                         _Text_33.Enabled = True
                         _Text_34.Enabled = True

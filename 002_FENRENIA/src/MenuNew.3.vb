@@ -271,12 +271,14 @@ Partial Public Class MenuNew
         Else
             DisplayPromptsToolStripMenuItem.Checked = False
         End If
+        PC_Consts.PromptsFlag = DisplayPromptsToolStripMenuItem.Checked
 
         If strName(86, 1) = "true" Then
             LockUp2ndResponderToolStripMenuItem1.Checked = True
         Else
             LockUp2ndResponderToolStripMenuItem1.Checked = False
         End If
+        PC_Consts.SecondResponderFlag = LockUp2ndResponderToolStripMenuItem1.Checked
 
         If strName(87, 1) = "true" Then
             ActivateResponseTimerToolStripMenuItem.Checked = True

@@ -231,6 +231,8 @@ Partial Public Class MenuNew
     ''' </summary>
     Private Sub tbTeams_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTeams.TextChanged
         Dim i As Integer
+        ' The box is the model 712's; other models keep the teams that IDMods found.
+        If PC_Consts.nModel <> 712 Then Exit Sub
         For i = 0 To 5
             bolTeams(i) = False
         Next

@@ -790,6 +790,7 @@ Partial Class ScoreBoard
         Me.lblQuestion.Name = "lblQuestion"
         Me.lblQuestion.Size = New System.Drawing.Size(70, 24)
         Me.lblQuestion.TabIndex = 32
+        Me.lblQuestion.UseCompatibleTextRendering = True
         Me.lblQuestion.Text = "Label7"
         Me.lblQuestion.Visible = False
         '

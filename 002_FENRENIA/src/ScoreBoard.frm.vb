@@ -313,6 +313,7 @@ Partial Friend Class ScoreBoard
             timerlabel.Text = CStr(ndigit1)
             Labeltimerstate.Text = "Bonus"
             namelabel.Text = "Bonus"
+            Label2.Text = "Response Timer"
             ResponseTimer.Enabled = True
             If Labelteam.Text = MenuNew._Text_0.Text Then B_1a = B_1a + 1
             If Labelteam.Text = MenuNew._Text_6.Text Then B_2a = B_2a + 1
@@ -368,12 +369,12 @@ Partial Friend Class ScoreBoard
         End If
         If VRFlag = True Then My.Computer.Audio.Stop()
         ' OLE colours are in BGR order.
-        If DefInstance.Labelalpha.Text = strName(W * 6 + 1, 1) Then _
+        If Labelalpha.Text = strName(W * 6 + 1, 1) Then _
                                                                                Labelalpha.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF)
 
-        If DefInstance.LabelGamma.Text = strName(W * 6 + 1, 1) Then _
+        If LabelGamma.Text = strName(W * 6 + 1, 1) Then _
                                                                                LabelGamma.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF)
-        If DefInstance.LabelBeta.Text = strName(W * 6 + 1, 1) Then _
+        If LabelBeta.Text = strName(W * 6 + 1, 1) Then _
                                                                                LabelBeta.BackColor = System.Drawing.ColorTranslator.FromOle(&H80FF)
 
         Labelteam.Text = Team(CObj(W), CObj(playernumber))

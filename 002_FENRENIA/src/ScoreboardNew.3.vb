@@ -240,6 +240,7 @@ Partial Public Class ScoreboardNew
         MainForm.ClearArm() 'clear all
         ' Every press lowers Qnum by one, with no lower bound.
         PC_Consts.Qnum = PC_Consts.Qnum - 1
+        Label2.Text = "Response Timer"
 
         If PC_Consts.TU_1a <> 0 Then
             PC_Consts.TU_1p = CInt((PC_Consts.TU_1c / PC_Consts.TU_1a) * 100)
@@ -293,6 +294,7 @@ Partial Public Class ScoreboardNew
             timerlabel.Text = CStr(ndigit1)
             Labeltimerstate.Text = "Bonus"
             namelabel.Text = "Bonus"
+            Label2.Text = "Response Timer"
             ResponseTimer.Enabled = True
             ' Each right click counts one more bonus attempt for the team whose name matches
             ' Labelteam. When no name matches, nothing is counted.

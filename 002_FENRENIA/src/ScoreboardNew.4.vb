@@ -58,13 +58,13 @@ Partial Class ScoreboardNew
             Dim a As String
             ' FromOle reads &H80FF as blue-green-red, which gives red 255, green 128 and blue 0 on
             ' the buzzing team's label.
-            If (ScoreBoard.DefInstance.Labelalpha.Text = strName(w * 6 + 1, 1)) Then Labelalpha.BackColor =
+            If (Labelalpha.Text = strName(w * 6 + 1, 1)) Then Labelalpha.BackColor =
                ColorTranslator.FromOle(&H80FF)
 
-            If (ScoreBoard.DefInstance.LabelGamma.Text = strName(w * 6 + 1, 1)) Then LabelGamma.BackColor =
+            If (LabelGamma.Text = strName(w * 6 + 1, 1)) Then LabelGamma.BackColor =
                ColorTranslator.FromOle(&H80FF)
 
-            If (ScoreBoard.DefInstance.LabelBeta.Text = strName(w * 6 + 1, 1)) Then LabelBeta.BackColor =
+            If (LabelBeta.Text = strName(w * 6 + 1, 1)) Then LabelBeta.BackColor =
                ColorTranslator.FromOle(&H80FF)
 
             Labelteam.Text = Team(w, playernumber)

@@ -470,6 +470,7 @@ Partial Class ScoreboardNew
         Me.lblQuestion.Name = "lblQuestion"
         Me.lblQuestion.Size = New System.Drawing.Size(202, 44)
         Me.lblQuestion.TabIndex = 63
+        Me.lblQuestion.UseCompatibleTextRendering = True
         Me.lblQuestion.Text = "lblQuestion"
         Me.lblQuestion.Visible = False
         '

@@ -12,7 +12,7 @@ Public Class SelviVio
         Label1.AutoSize = True
         Label1.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold)
         Label1.Location = New System.Drawing.Point(32, 26)
-        Label1.Text = "Triple Q" & vbCrLf & "Quiz questions for Inquisitor matches"
+        Label1.Text = "Triple Q" & vbCrLf & "Quiz question files"
         LinkLabel1.AutoSize = True
         LinkLabel1.Font = New System.Drawing.Font("Arial", 11.25!)
         LinkLabel1.Location = New System.Drawing.Point(12, 100)

@@ -147,4 +147,13 @@ Public Class LeaderBoardTests
         MouseMove(lb)
         Assert.Equal("", lb.TextLabel.Text)
     End Sub
+
+    <Fact>
+    Public Sub TeamsFoundAtTheStartAreScoredAndCounted()
+        Dim lb = OpenSortedBoard(Of FENRENIA.LeaderBoard)(Function(m) m.tsmiLeaderboard, modules:=4)
+        Assert.True(lb.lblS3.Enabled)
+        Assert.True(lb.lblS4.Enabled)
+        Assert.False(lb.lblS5.Enabled)
+        Assert.Equal(24, StatRowMax)
+    End Sub
 End Class

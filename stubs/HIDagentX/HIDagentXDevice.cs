@@ -1,4 +1,4 @@
-// Stands in for the HIDagentX ActiveX control with Inquisitor team buzzer modules attached to it.
+// Stands in for the HIDagentX ActiveX control with team buzzer modules attached to it.
 // It is a stand-in for the device, so that the program runs and is tested without the control or
 // the hardware; it is not a rebuild of the control. It answers the calls the program makes as
 // those calls expect (see MainForm.OpenOurHid, HIDagent_OnOpenIntf, IDMods, ReadRptsBtn_Click and
@@ -16,8 +16,9 @@
 //   ClearArm sends no &H7D, is armed by &H7C, and its next read is idle whatever). An armed
 //   module latches the first press queued for it, if it has none yet, and gives it in every read
 //   until &H7C. A press for a module that is not armed, or that already holds one, is dropped when
-//   the module is next read, as the buttons do nothing then. On a model 712, &HF0 makes the
-//   receiver take the next command value as its channel, which later ID replies give. All other
+//   the module is next read or sent a command, as the buttons do nothing then. On a model 712,
+//   &HF0 makes the receiver take the next command value as its channel, which later ID replies
+//   give; a command named here is applied as that command and ends the code mode. All other
 //   commands (&H7F, &H16, LEDs 1-4) are taken and do nothing here.
 //
 // Settings, read from environment variables when the class is first used and again by Reset():
@@ -195,15 +196,25 @@ namespace HIDagentXStub
                     module.IdleOwed = false;
                     return idle;
                 }
-                for (int i = Presses.Count; i > 0; i--)
-                {
-                    int[] press = Presses.Dequeue();
-                    if (press[0] != m)
-                        Presses.Enqueue(press);
-                    else if (module.Armed && module.Hit == null)
-                        module.Hit = new int[] { press[1], 0, press[2], press[3] };
-                }
+                Settle(m);
                 return module.Hit != null ? (int[])module.Hit.Clone() : idle;
+            }
+        }
+
+        /// <summary>
+        /// Module m takes its queued presses: an armed module with none latched latches the first;
+        /// the others are dropped.
+        /// </summary>
+        private static void Settle(int m)
+        {
+            Module module = modules[m];
+            for (int i = Presses.Count; i > 0; i--)
+            {
+                int[] press = Presses.Dequeue();
+                if (press[0] != m)
+                    Presses.Enqueue(press);
+                else if (module.Armed && module.Hit == null)
+                    module.Hit = new int[] { press[1], 0, press[2], press[3] };
             }
         }
 
@@ -246,12 +257,17 @@ namespace HIDagentXStub
                 if (m >= modules.Length)
                     return;
                 Module module = modules[m];
+                ReadPressFile();
+                Settle(m);
                 if (module.ChannelPending)
                 {
-                    // After &HF0 the receiver takes the next value as its channel.
+                    // After &HF0 the receiver takes the next value as its channel, unless it is a command.
                     module.ChannelPending = false;
-                    channel = command;
-                    return;
+                    if (Array.IndexOf(new int[] { 0x7C, 0x7D, 123, 0x7F, 0x16, 0xF0 }, command) < 0)
+                    {
+                        channel = command;
+                        return;
+                    }
                 }
                 switch (command)
                 {
@@ -328,7 +344,7 @@ namespace HIDagentXStub
                 currentIntf = m;
                 any = true;
                 if (sink != null)
-                    sink.OnOpenIntf(m, opened.Count - 1, opened.Count, "Inquisitor team module " + (m + 1));
+                    sink.OnOpenIntf(m, opened.Count - 1, opened.Count, "Team module " + (m + 1));
             }
             return any;
         }
@@ -348,6 +364,7 @@ namespace HIDagentXStub
         public int CurrentIntf_Handle() { return IsCurrentOpen ? HandleBase + currentIntf : 0; }
         public int CurrentIntf_VID() { return IsCurrentOpen ? VendorID : 0; }
         public int CurrentIntf_PID() { return IsCurrentOpen ? model : 0; }
+        // The maker and product strings are the ones TFourCh compares.
         public string CurrentIntf_Mfr() { return IsCurrentOpen ? "Educational Technologies" : ""; }
         public string CurrentIntf_Prod() { return IsCurrentOpen ? "Inquisitor USB" : ""; }
         public int CurrentIntf_Version() { return IsCurrentOpen ? 1 : 0; }
