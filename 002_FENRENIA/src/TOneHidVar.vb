@@ -10,7 +10,6 @@ Friend Class TOneHidVar
 	Private FIdentity As Short
 	Private FUsage As Integer
 	Private FUsagePage As Integer
-	Private FName As String
 	Private HIDagent As Object
 	Private FVarIndex As Integer = -1
 	Private FRptIndex As Integer = -1
@@ -21,7 +20,6 @@ Friend Class TOneHidVar
 		FIdentity = Identity
 		FUsage = Usage
 		FUsagePage = UsagePage
-		FName = Name
 	End Sub
 
 	''' <summary>

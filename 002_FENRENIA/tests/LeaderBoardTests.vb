@@ -8,8 +8,8 @@ Imports FENRENIA.PC_Consts
 ''' </summary>
 Public Class LeaderBoardTests
 
-    Private Shared Function OpenLeaderBoard(Optional setUp As Action(Of FENRENIA.MenuNew) = Nothing) As FENRENIA.LeaderBoard
-        Return OpenSortedBoard(Of FENRENIA.LeaderBoard)(Function(m) m.tsmiLeaderboard, setUp)
+    Private Shared Function OpenLeaderBoard(Optional setUp As Action(Of FENRENIA.MenuNew) = Nothing, Optional modules As Integer = 2) As FENRENIA.LeaderBoard
+        Return OpenSortedBoard(Of FENRENIA.LeaderBoard)(Function(m) m.tsmiLeaderboard, setUp, modules)
     End Function
 
     <Fact>
@@ -150,7 +150,7 @@ Public Class LeaderBoardTests
 
     <Fact>
     Public Sub TeamsFoundAtTheStartAreScoredAndCounted()
-        Dim lb = OpenSortedBoard(Of FENRENIA.LeaderBoard)(Function(m) m.tsmiLeaderboard, modules:=4)
+        Dim lb = OpenLeaderBoard(modules:=4)
         Assert.True(lb.lblS3.Enabled)
         Assert.True(lb.lblS4.Enabled)
         Assert.False(lb.lblS5.Enabled)
