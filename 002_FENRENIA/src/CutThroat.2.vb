@@ -387,7 +387,7 @@ Partial Friend Class CutThroat
 		' "07". This rebuilds " 5:07", with the leading space that Str adds.
 		Minutes = Val(Strings.Left(MenuNew._Texttimer_6.Text, 3))
 		Seconds = Val(Strings.Right(MenuNew._Texttimer_6.Text, 2))
-		SecString = Str(Seconds)
+		SecString = Trim(Str(Seconds))
 		If Seconds < 10 Then SecString = "0" & Trim(Str(Val(Strings.Right(MenuNew._Texttimer_6.Text, 1))))
 		If Seconds = 0 Then SecString = "00"
 		clocklabel.Text = Str(Minutes) & ":" & SecString
