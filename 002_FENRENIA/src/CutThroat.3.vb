@@ -20,7 +20,7 @@ Partial Friend Class CutThroat
         ScoreLabel.BackColor = Color.Transparent
         ' When this holds, only the flags, the blink timer and the mods are cleared. Buzzers are
         ' not re-armed, the board is not re-sorted and MainForm.Timer1 is left as it is.
-        If SecondResponderFlag And Not ScoreIncreasedFlag And GotOneFlag = 1 Then
+        If SecondResponderFlag And Not ScoreIncreasedFlag And GotOneFlag Then
             SecondResponderFlag = False
             GotOneFlag = False
             TimerBlink.Enabled = False
@@ -112,7 +112,7 @@ Partial Friend Class CutThroat
             ndigit1 = CShort(Val(My.Forms.MenuNew._Texttimer_8.Text))
             timerlabel.Text = CStr(ndigit1)
             Labeltimerstate.Text = "Bonus"
-            namelabel.Text = ""
+            namelabel.Text = "Bonus"
             ResponseTimer.Enabled = True
         End If
     End Sub
