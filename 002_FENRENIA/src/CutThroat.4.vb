@@ -93,9 +93,8 @@ Partial Class CutThroat
         End If
 
         If TxtFlag Then
-            ' At 45 the index resets to 1 and is then advanced, so the question after 45 is 2, not
-            ' 1.
-            If Qnum = 45 Then Qnum = 1
+            ' At 45 the index resets to 0 and is then advanced, so the question after 45 is 1.
+            If Qnum = 45 Then Qnum = 0
             Qnum += 1
             lblAns.Visible = False
             lblQuestion.Visible = False
@@ -384,9 +383,8 @@ Partial Class CutThroat
             ' This adds the elapsed response time, which is the limit minus the remaining seconds.
             ' With a limit of 10 and 7 showing, it adds 3.
             strName((W * 6) + Playernumber + 1, 5) = Val(strName((W * 6) + Playernumber + 1, 5)) + Val(MenuNew._Texttimer_7.Text) - Val(timerlabel.Text)
-            ' Team time goes to row W + 1. That row matches the buzz-count row (W * 6) + 1 only
-            ' when W is 0.
-            strName(W + 1, 5) = Val(strName(W + 1, 5)) + Val(MenuNew._Texttimer_7.Text) - Val(timerlabel.Text)
+            ' Team time goes to row (W * 6) + 1, the same row as the team buzz count.
+            strName((W * 6) + 1, 5) = Val(strName((W * 6) + 1, 5)) + Val(MenuNew._Texttimer_7.Text) - Val(timerlabel.Text)
         End If
         If CompSpotterFlag Then
             Voice.speak(strName((W * 6) + Playernumber + 1, 1), SpeechInterupt)
