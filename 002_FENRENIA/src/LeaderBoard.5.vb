@@ -94,6 +94,7 @@ RestartVRA:
             CurrentQuestNum = CurrentQuestNum + 1
             Exit Sub
         Else : result = MsgBox("End of questions", MsgBoxStyle.OkOnly)
+            CurrentQuestNum = CurrentQuestNum + 1
         End If
         Exit Sub
     End Sub
@@ -226,7 +227,6 @@ RestartR:
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
-                result = MsgBox("true   " & currentSlide, MsgBoxStyle.OkOnly)
                 Screen.Show()
                 Screen.PictureBox1.Visible = True
                 PPTViewer.NextSlide()
@@ -270,6 +270,7 @@ RestartR:
             CurrentQuestNum = CurrentQuestNum + 1
             Exit Sub
         Else : result = MsgBox("End of questions", MsgBoxStyle.OkOnly)
+            CurrentQuestNum = CurrentQuestNum + 1
         End If
     End Sub
 
@@ -305,7 +306,7 @@ RestartR:
         End If
         ' Every line up to the one starting "ANSWER" is part of the question. A line ending in
         ' "png" is taken as the picture name, and only the last one is kept.
-        While Strings.Left(SBTextLine(Qnum), 6) <> "ANSWER"
+        While Strings.Left(SBTextLine(Qnum), 6) <> "ANSWER" And Strings.Left(SBTextLine(Qnum), 3) <> "EOF"
             'check graphics file flag
             If Strings.Right(SBTextLine(Qnum), 3) <> "png" Then
                 mystring = mystring + SBTextLine(Qnum)
@@ -315,6 +316,10 @@ RestartR:
                 Qnum = Qnum + 1
             End If
         End While
+        If Strings.Left(SBTextLine(Qnum), 3) = "EOF" Then
+            MsgBox("End of question Set")
+            Exit Sub
+        End If
         ' mystring starts with Chr(34), so the spoken and shown question begins with a
         ' double-quote character.
         strRepeat = mystring
@@ -442,6 +447,7 @@ RestartR:
             CurrentQuestNum = CurrentQuestNum + 1
             Exit Sub
         Else : result = MsgBox("End of questions", MsgBoxStyle.OkOnly)
+            CurrentQuestNum = CurrentQuestNum + 1
         End If
     End Sub
 End Class
