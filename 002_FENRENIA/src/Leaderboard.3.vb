@@ -563,9 +563,9 @@ Partial Friend Class LeaderBoard
 			Refresh()
 			If CompSpotterFlag Then Voice.speak("clock expired", SpeechInterupt)
 		End If
-		' This runs on every tick, not only at expiry. doneThat limits it to one slide advance per
+		' This runs only at expiry. doneThat limits it to one slide advance per
 		' reset of that flag.
-		If PPTFlag And (Not doneThat) Then
+		If PPTFlag And (Not doneThat) And Minutes = 0 And Seconds = 0 Then
 			PPTViewer.NextSlide()
 			doneThat = True
 		End If
