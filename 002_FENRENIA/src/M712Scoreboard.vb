@@ -11,7 +11,7 @@ Public Class M712Scoreboard
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
 
-        If Val(tbTeams.Text) < 1 Or Val(tbTeams.Text) > 8 Then
+        If Val(tbTeams.Text) < 2 Or Val(tbTeams.Text) > 8 Then
             ' Val ignores the trailing space, so this gives 2 teams. Setting Text also reruns
             ' tbTeams_TextChanged, which updates Teams.
             tbTeams.Text = "2 "
