@@ -203,7 +203,7 @@ Partial Public Class MenuNew
                 StatRowMax = StatRowMax + 1
                 strStat(StatRowMax, 1) = strName(i, 1)
                 For m = 2 To 7
-                    strName(i, m) = ""
+                    strStat(StatRowMax, m) = strName(i, m)
                 Next m
             End If
 
@@ -619,6 +619,8 @@ Partial Public Class MenuNew
             'START WITH HTML CODES NEEDED BEFORE FILE WRITE
             PC_Consts.strName(81, 1) = "RoyalBlue"
             PC_Consts.strName(80, 1) = "Maroon"
+            PC_Consts.BackGndColor = "RoyalBlue"
+            PC_Consts.TextColor = "Maroon"
             ScoreBoard.BackColor = Color.RoyalBlue
             LeaderBoard.BackColor = Color.RoyalBlue
             LeaderBoard.Labeltimerstate.BackColor = Color.RoyalBlue
