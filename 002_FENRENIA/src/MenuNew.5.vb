@@ -27,6 +27,7 @@ Partial Public Class MenuNew
         _Text_18.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_19.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_20.BackColor = System.Drawing.Color.WhiteSmoke
+        _Text_21.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_22.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_23.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_24.BackColor = System.Drawing.Color.WhiteSmoke
@@ -40,6 +41,7 @@ Partial Public Class MenuNew
         _Text_32.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_33.BackColor = System.Drawing.Color.WhiteSmoke
         _Text_34.BackColor = System.Drawing.Color.WhiteSmoke
+        _Text_35.BackColor = System.Drawing.Color.WhiteSmoke
     End Sub
     ''' <summary>
     ''' The two branches mirror each other. Checked shows the fixed 4 and 10 point buttons for A, B
@@ -171,7 +173,7 @@ Partial Public Class MenuNew
     End Sub
 
     Private Sub ComputerModeratorToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerModeratorToolStripMenuItem.CheckedChanged
-        If QuestionOptionsToolStripMenuItem.Checked = True Then
+        If ComputerModeratorToolStripMenuItem.Checked = True Then
             QuestionOptionsToolStripMenuItem.Enabled = True
             tsmiNone.Checked = False
             CompModerator.Show()
@@ -317,7 +319,6 @@ Partial Public Class MenuNew
         Else
             MsgBox("Clasiic Scoreboard must be selected to use Statistics")
             KeepMatchStatsToolStripMenuItem.Checked = False
-            Exit Sub
         End If
         If KeepMatchStatsToolStripMenuItem.Checked = False Then
             StatsFlag = False
@@ -422,12 +423,14 @@ Partial Public Class MenuNew
     Private Sub omitStatDisplayToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles omitStatDisplayToolStripMenuItem2.Click
         If Me.omitStatDisplayToolStripMenuItem2.Checked = False Then
             ScoreboardNew.Label11.Visible = False
+            ScoreboardNew.Label12.Visible = False
             ScoreboardNew.Label13.Visible = False
             ScoreboardNew.Label14.Visible = False
             ScoreboardNew.Label15.Visible = False
             ScoreboardNew.Label16.Visible = False
             ScoreboardNew.Label17.Visible = False
             ScoreboardNew.Label18.Visible = False
+            ScoreboardNew.Label19.Visible = False
             ScoreboardNew.Label27.Visible = False
             ScoreboardNew.Label28.Visible = False
             ScoreboardNew.Label36.Visible = False
