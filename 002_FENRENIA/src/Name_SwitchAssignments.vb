@@ -81,66 +81,66 @@ Module Name_SwitchAssignments
                 MenuNew._Text_23.BackColor = Color.LightGreen
             Case 25
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 26
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_25.BackColor = Color.LightGreen
             Case 26
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 27
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_26.BackColor = Color.LightGreen
             Case 27
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 28
-                MenuNew._Text_1.BackColor = Color.LightGreen
+                MenuNew._Text_27.BackColor = Color.LightGreen
             Case 28
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 29
-                MenuNew._Text_2.BackColor = Color.LightGreen
+                MenuNew._Text_28.BackColor = Color.LightGreen
             Case 29
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 30
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_29.BackColor = Color.LightGreen
             Case 31
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 32
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_31.BackColor = Color.LightGreen
             Case 32
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 33
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_32.BackColor = Color.LightGreen
             Case 33
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 34
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_33.BackColor = Color.LightGreen
             Case 34
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 35
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_34.BackColor = Color.LightGreen
             Case 35
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 36
-                MenuNew._Text_1.BackColor = Color.LightGreen
+                MenuNew._Text_35.BackColor = Color.LightGreen
 
             Case 37
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 38
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_37.BackColor = Color.LightGreen
             Case 38
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 39
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_38.BackColor = Color.LightGreen
             Case 39
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 40
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_39.BackColor = Color.LightGreen
             Case 40
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 41
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_40.BackColor = Color.LightGreen
             Case 41
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 42
-                MenuNew._Text_1.BackColor = Color.LightGreen
+                MenuNew._Text_41.BackColor = Color.LightGreen
 
             Case 43
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 44
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_43.BackColor = Color.LightGreen
             Case 44
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 45
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_44.BackColor = Color.LightGreen
             Case 45
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 46
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_45.BackColor = Color.LightGreen
             Case 46
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 47
-                MenuNew._Text_3.BackColor = Color.LightGreen
+                MenuNew._Text_46.BackColor = Color.LightGreen
             Case 47
                 SwitchToRowIndex((W * 6) + Playernumber + 1, 1) = 48
-                MenuNew._Text_1.BackColor = Color.LightGreen
+                MenuNew._Text_47.BackColor = Color.LightGreen
         End Select
     End Sub
 
