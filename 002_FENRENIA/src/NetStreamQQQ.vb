@@ -56,6 +56,8 @@ Public Class NetStreamQQQ
         WebPassword = requestReader.ReadLine
 
         If WebPassword <> PassWord Then
+            requestReader.Close()
+            response.Close()
             MsgBox("Wrong password for this weeks questions.  Please visit the webpage for current password.") : Exit Sub
         End If
 
