@@ -62,6 +62,8 @@ Public Class NetStreamSB
         If Strings.Left(sTextLine, 2) <> PassWord Then
             MsgBox("Wrong password for this weeks questions.  Please visit the webpage for current password.")
             SBFlag = False
+            SBQuestionsText.Close()
+            SBQuestionResponse.Close()
             Exit Sub
         End If
         Do
@@ -70,7 +72,7 @@ Public Class NetStreamSB
             If sTextLine = "" Then
                 Exit Do
             End If
-            ' Stopping here keeps room for the three "EOF" markers written at ItemIndex+1 to +3
+            ' Stopping here keeps room for the "EOF" markers written at ItemIndex to ItemIndex+3
             ' inside SBTextLine.
             If ItemIndex + 4 > UBound(SBTextLine) Then
                 Exit Do
@@ -78,6 +80,7 @@ Public Class NetStreamSB
             SBTextLine(ItemIndex) = sTextLine
             ItemIndex = ItemIndex + 1
         Loop
+        SBTextLine(ItemIndex) = "EOF"
         SBTextLine(ItemIndex + 1) = "EOF"
         SBTextLine(ItemIndex + 2) = "EOF"
         SBTextLine(ItemIndex + 3) = "EOF"
