@@ -190,8 +190,8 @@ FindTeams:
         ' minutes. Right gives "05", which yields 5 seconds.
         Minutes = Val(Microsoft.VisualBasic.Left(MenuNew._Texttimer_6.Text, 3))
         Seconds = Val(Microsoft.VisualBasic.Right(MenuNew._Texttimer_6.Text, 2))
-        SecString = Str(Seconds)
-        If Seconds < 10 Then SecString = "0" & Str(Val(Microsoft.VisualBasic.Right(MenuNew._Texttimer_6.Text, 1)))
+        SecString = LTrim(Str(Seconds))
+        If Seconds < 10 Then SecString = "0" & LTrim(Str(Val(Microsoft.VisualBasic.Right(MenuNew._Texttimer_6.Text, 1))))
         If Seconds = 0 Then SecString = "00"
 
         ' Right of six characters fits minutes up to 99. For example, 12 minutes and 30 seconds
