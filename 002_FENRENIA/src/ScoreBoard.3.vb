@@ -131,7 +131,7 @@ Partial Friend Class ScoreBoard
                 strName(W * 6 + Playernumber + 1, 2) = Str(Val(strName(W * 6 + Playernumber + 1, 2)) - 1)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
-                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 2)) - Increment)
+                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 3)) - Increment)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + 1, 2) = Str(Val(strName(W * 6 + 1, 2)) - 1)
@@ -196,7 +196,7 @@ Partial Friend Class ScoreBoard
                 strName(W * 6 + Playernumber + 1, 2) = Str(Val(strName(W * 6 + Playernumber + 1, 2)) - 1)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
-                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 2)) - Increment)
+                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 3)) - Increment)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + 1, 2) = Str(Val(strName(W * 6 + 1, 2)) - 1)
@@ -258,7 +258,7 @@ Partial Friend Class ScoreBoard
                 strName(W * 6 + Playernumber + 1, 2) = Str(Val(strName(W * 6 + Playernumber + 1, 2)) - 1)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
-                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 2)) - Increment)
+                strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 3)) - Increment)
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + 1, 2) = Str(Val(strName(W * 6 + 1, 2)) - 1)
@@ -340,9 +340,8 @@ Partial Friend Class ScoreBoard
 
 
         If TxtFlag Then 'Text?
-            ' Qnum runs 45, then 1, then 2, so the question after 45 is question 2. Question 1 is
-            ' reached only when Qnum starts below 1.
-            If Qnum = 45 Then Qnum = 1
+            ' Qnum runs 44, 45, then 1, so the question after 45 is question 1.
+            If Qnum = 45 Then Qnum = 0
             Qnum = Qnum + 1
             ' Both labels are hidden first so an earlier answer is not left on screen with the new
             ' question.
@@ -463,10 +462,13 @@ Partial Friend Class ScoreBoard
 
                 Next data
             Else
-                ' A name not yet in strStat gets the next row with only column 1 set. Its columns
-                ' 2 to 5 are added on later calls.
+                ' A name not yet in strStat gets the next row, with columns 1 to 5 copied from
+                ' strName.
                 StNumStudent += 1
                 strStat(StNumStudent, 1) = strName(Student, 1)
+                For data = 2 To 5
+                    strStat(StNumStudent, data) = strName(Student, data)
+                Next data
             End If
 
         Next Student
