@@ -216,7 +216,7 @@ Partial Friend Class ScoreBoard
 
 				' Row W*6+1 is updated as well. When Playernumber is 0 it is the same row, so that
 				' row changes twice.
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) + Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + 1)
 
@@ -243,7 +243,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) - 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) - Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
@@ -268,7 +268,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) + 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) + Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + 1)
 
@@ -313,7 +313,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) + 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) + Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + 1)
 
@@ -360,7 +360,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) + 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) + Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + 1)
 
@@ -404,7 +404,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) + 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) + Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) + 1)
 
