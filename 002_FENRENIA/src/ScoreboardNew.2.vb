@@ -171,7 +171,7 @@ Partial Public Class ScoreboardNew
         Seconds = Val(Strings.Right(CStr(MenuNew._Texttimer_6.Text), 2))
         SecString = Str(Seconds)
         If Seconds < 10 Then
-            SecString = "0" & Str(Val(Mid(CStr(MenuNew._Texttimer_6.Text), 1, 1)))
+            SecString = "0" & Mid(Str(Seconds), 2)
         End If
         ' A zero seconds value is always shown as "00".
         If Seconds = 0 Then
@@ -233,7 +233,7 @@ Partial Public Class ScoreboardNew
         If Button = 1 Then
             CurrentScore = Val(ascorelabel.Text)
             CurrentScore = CurrentScore + Increment
-            ascorelabel.Text = Mid(Str(CurrentScore), 3, 1)
+            ascorelabel.Text = CStr(CurrentScore)
             ScoreIncreasedFlag = True
         End If
 
@@ -242,8 +242,7 @@ Partial Public Class ScoreboardNew
             CurrentScore = CurrentScore - Increment
             ascorelabel.Text = Mid(Str(CurrentScore), 3)
         End If
-        MenuNew.txtScore0.Text = Mid(Str(CurrentScore), 3)
-        MenuNew.txtScore0.Text = Mid(Str(CurrentScore), 3, 1)
+        If Button = 1 Or Button = 2 Then MenuNew.txtScore0.Text = CStr(CurrentScore)
     End Sub
 
     Private Sub ascorelabel_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
@@ -260,15 +259,16 @@ Partial Public Class ScoreboardNew
         If Button = 1 Then
             CurrentScore = Val(gscorelabel.Text)
             CurrentScore = CurrentScore + Increment
-            gscorelabel.Text = Mid(Str(CurrentScore), 3, 1)
+            gscorelabel.Text = CStr(CurrentScore)
             ScoreIncreasedFlag = True
         End If
 
         If Button = 2 Then
             CurrentScore = Val(gscorelabel.Text)
             CurrentScore = CurrentScore - Increment
-            gscorelabel.Text = Mid(Str(CurrentScore), 3, 1)
+            gscorelabel.Text = CStr(CurrentScore)
         End If
+        If Button = 1 Or Button = 2 Then MenuNew.txtScore2.Text = CStr(CurrentScore)
 
     End Sub
 
@@ -331,16 +331,16 @@ Partial Public Class ScoreboardNew
         If Button = 1 Then
             CurrentScore = Val(bscorelabel.Text)
             CurrentScore = CurrentScore + Increment
-            bscorelabel.Text = Mid(Str(CurrentScore), 3, 1)
+            bscorelabel.Text = CStr(CurrentScore)
             ScoreIncreasedFlag = True
         End If
 
         If Button = 2 Then
             CurrentScore = Val(bscorelabel.Text)
             CurrentScore = CurrentScore - Increment
-            bscorelabel.Text = Mid(Str(CurrentScore), 3, 1)
+            bscorelabel.Text = CStr(CurrentScore)
         End If
-        MenuNew.txtScore1.Text = Mid(Str(CurrentScore), 3, 1)
+        If Button = 1 Or Button = 2 Then MenuNew.txtScore1.Text = CStr(CurrentScore)
     End Sub
     Private Sub gscorelabel_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
         Dim Button As Short = eventArgs.Button \ &H100000
