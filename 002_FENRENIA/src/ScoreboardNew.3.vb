@@ -180,7 +180,7 @@ Partial Public Class ScoreboardNew
         ' Str puts a leading space before a non-negative number, so Str(45) is " 45" and Mid from
         ' position 2 gives "45".
         PC_Consts.SecString = Mid(Str(PC_Consts.Seconds), 2, 2)
-        If PC_Consts.Seconds < 10 Then PC_Consts.SecString = "0" & Mid(Str(PC_Consts.Seconds), 1)
+        If PC_Consts.Seconds < 10 Then PC_Consts.SecString = "0" & Mid(Str(PC_Consts.Seconds), 2)
         ClockLabel.Text = Str(PC_Consts.Minutes) & ":" & PC_Consts.SecString
         MenuNew._Texttimer_6.Text = Str(PC_Consts.Minutes) & ":" & PC_Consts.SecString
 
