@@ -235,7 +235,7 @@ Partial Class ScoreboardNew
                 Score = Score + Increment
                 ' With Playernumber 255, no player or team row is touched. During a bonus only the
                 ' bonus counters change.
-                If namelabel.Text <> "Bonus" And Not Playernumber = 255 Then
+                If namelabel.Text <> "Bonus" And namelabel.Text <> "Math Bonus" And Not Playernumber = 255 Then
                     strName(W * 6 + PlayerNumber + 1, 3) =
                        Str(Val(strName(W * 6 + PlayerNumber + 1, 3)) + Increment)
                     strName(W * 6 + PlayerNumber + 1, 2) =
@@ -254,7 +254,7 @@ Partial Class ScoreboardNew
                     End If
                 End If
 
-                If namelabel.Text = "Bonus" Or namelabel.Text = "Time Expired" Then
+                If namelabel.Text = "Bonus" Or namelabel.Text = "Math Bonus" Or namelabel.Text = "Time Expired" Then
                     ResponseTimer.Enabled = False
                     B_1c = B_1c + 1
                     If B_1a <> 0 Then
@@ -297,7 +297,7 @@ Partial Class ScoreboardNew
             Case &H100000   ' Left Button
                 bscore = Val(bscorelabel.Text)
                 bscore = bscore + Increment
-                If namelabel.Text <> "Bonus" And Not Playernumber = 255 Then
+                If namelabel.Text <> "Bonus" And namelabel.Text <> "Math Bonus" And Not Playernumber = 255 Then
                     strName(W * 6 + PlayerNumber + 1, 3) = Str(Val(strName(W * 6 + PlayerNumber + 1, 3)) + Increment)
                     strName(W * 6 + PlayerNumber + 1, 2) = Str(Val(strName(W * 6 + PlayerNumber + 1, 2)) + 1)
                     strName(W * 6 + 1, 3) = Str(Val(strName(W * 6 + 1, 3)) + Increment)
@@ -310,7 +310,7 @@ Partial Class ScoreboardNew
                     End If
                 End If
 
-                If namelabel.Text = "Bonus" Or namelabel.Text = "Time Expired" Then
+                If namelabel.Text = "Bonus" Or namelabel.Text = "Math Bonus" Or namelabel.Text = "Time Expired" Then
                     ResponseTimer.Enabled = False
                     B_2c = B_2c + 1
                     If B_2a <> 0 Then
@@ -344,7 +344,7 @@ Partial Class ScoreboardNew
             Case &H100000   ' Left Button
                 gscore = Val(gscorelabel.Text)
                 gscore = gscore + Increment
-                If namelabel.Text <> "Bonus" And Not Playernumber = 255 Then
+                If namelabel.Text <> "Bonus" And namelabel.Text <> "Math Bonus" And Not Playernumber = 255 Then
                     strName(W * 6 + PlayerNumber + 1, 3) =
                        Str(Val(strName(W * 6 + PlayerNumber + 1, 3)) + Increment)
                     strName(W * 6 + PlayerNumber + 1, 2) =
@@ -360,7 +360,7 @@ Partial Class ScoreboardNew
                     End If
                 End If
 
-                If namelabel.Text = "Bonus" Or namelabel.Text = "Time Expired" Then
+                If namelabel.Text = "Bonus" Or namelabel.Text = "Math Bonus" Or namelabel.Text = "Time Expired" Then
                     ResponseTimer.Enabled = False
                     B_3c = B_3c + 1
                     If B_3a <> 0 Then
@@ -370,10 +370,9 @@ Partial Class ScoreboardNew
                 End If
 
                 gscorelabel.Text = VB.Right(Str(gscore), 3)
+                ' Here the flag is set for the left button only.
+                ScoreIncreasedFlag = True
         End Select
-
-        ' Here the flag is set for either button, because it sits between the two Select blocks.
-        ScoreIncreasedFlag = True
 
         Select Case Button
             Case &H200000   ' Right Button
