@@ -235,6 +235,9 @@ Partial Public Class ScoreboardNew
             Else
                 NextAvail = NextAvail + 1
                 PC_Consts.strStat(NextAvail, 1) = PC_Consts.strName(i, 1)
+                For k = 2 To 5
+                    PC_Consts.strStat(NextAvail, k) = PC_Consts.strName(i, k)
+                Next k
             End If
         Next
 
