@@ -2,7 +2,7 @@ Public Class SoundForm
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim strPath As String = System.IO.Path.GetDirectoryName( _
-                System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+                System.Reflection.Assembly.GetExecutingAssembly().Location)
         Dim OpenFileDialog1 As New OpenFileDialog
         With OpenFileDialog1
             .InitialDirectory = strPath
@@ -96,6 +96,10 @@ Public Class SoundForm
                 strName(63, 1) = strSoundFile
                 Label7.Text = "Team 8 Buzz-in sound assigned" & Sound(10)
         End Select
+        If indx >= 0 AndAlso indx <= 9 Then
+            Label7.Visible = True
+            Timer1.Enabled = True
+        End If
 
     End Sub
 
