@@ -445,6 +445,7 @@ LocalErr:
 		Set(ByVal Value As TOneHidVar)
 			On Error GoTo LocalErr
 			FData4 = Value
+			Variable(3) = FData4
 			Exit Property
 LocalErr: 
 			RaiseError(9999, "TFourCh:Data4 Property Set")
