@@ -16,6 +16,7 @@ Public Class frmPassWord
         If PassWord = "" Then  ' if there is no password entry
             ' Writes the default to the registry so later loads find a stored password.
             My.Computer.Registry.SetValue(c_strKeyName, "word", "quickrecall") ' set default
+            PassWord = "quickrecall"
         End If
     End Sub
 
@@ -54,9 +55,10 @@ Public Class frmPassWord
         ' The old password must match and the new one must not be empty before anything is saved.
         If TextBox1.Text = PassWord And TextBox2.Text <> "" Then    ' enter old, then enter and re-enter new password in TextBox2 and TextBox3
             If TextBox2.Text = TextBox3.Text Then   ' new password entries match
-                ' Only the registry changes. Continue still compares against the value read at
-                ' load.
+                ' The registry and the in-memory value both change, so Continue accepts the new
+                ' password.
                 My.Computer.Registry.SetValue(c_strKeyName, "word", TextBox2.Text)
+                PassWord = TextBox2.Text
                 MsgBox("Password has been changed.")
             Else
                 MsgBox("Passwords don't match.  Please enter new password again.")
