@@ -27,7 +27,7 @@ Public Class frmStats
         Else
             Label4.Text = Label4.Text + "  " + vbCrLf
         End If
-        If Val(FENRENIA.PC_Consts.strStat(iStatRow, 5)) <> 0 Then
+        If Val(FENRENIA.PC_Consts.strStat(iStatRow, 4)) <> 0 Then
             ' Column 5 over column 4, rounded to one decimal. Example: 7 over 3 is 2.333,
             ' Int(23.83) gives 23, and 23 over 10 is 2.3.
             R = Val(FENRENIA.PC_Consts.strStat(iStatRow, 5)) / Val(FENRENIA.PC_Consts.strStat(iStatRow, 4))
