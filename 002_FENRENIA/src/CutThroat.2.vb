@@ -549,9 +549,9 @@ Partial Friend Class CutThroat
 			soundtimer.Enabled = True
 			ClearSoundFlag = False
 		End If
-		' doneThat is set as soon as the slide advances, so later ticks don't advance it again
-		' while the flag stays True.
-		If PPTFlag And doneThat = False Then
+		' This runs only at expiry. doneThat is set as soon as the slide advances, so it advances
+		' once until the flag is reset.
+		If PPTFlag And doneThat = False And Minutes = 0 And Seconds = 0 Then
 			PPTViewer.NextSlide()
 			doneThat = True
 		End If
