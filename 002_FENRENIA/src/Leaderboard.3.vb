@@ -395,7 +395,7 @@ Partial Friend Class LeaderBoard
 		' 5.
 		Minutes = Val(VB.Left(MenuNew._Texttimer_6.Text, 3))
 		Seconds = Val(VB.Right(MenuNew._Texttimer_6.Text, 2))
-		SecString = Str(Seconds)
+		SecString = Trim(Str(Seconds))
 
 		If Seconds < 10 Then
 			' Seconds below 10 are rebuilt from the last digit alone, so "12:05" shows as "

@@ -169,7 +169,7 @@ Partial Public Class ScoreboardNew
         ' characters give the seconds. For example, " 5:30" gives 5 and 30.
         Minutes = Val(Strings.Left(CStr(MenuNew._Texttimer_6.Text), 3))
         Seconds = Val(Strings.Right(CStr(MenuNew._Texttimer_6.Text), 2))
-        SecString = Str(Seconds)
+        SecString = Mid(Str(Seconds), 2)
         If Seconds < 10 Then
             SecString = "0" & Mid(Str(Seconds), 2)
         End If
