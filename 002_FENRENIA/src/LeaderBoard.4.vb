@@ -117,8 +117,7 @@ Partial Friend Class LeaderBoard
         End If
 
         ' This runs straight after the block above on the same right click. spacekey clears the
-        ' buzz state and the name label, so the bonus timer ends up running with an empty name
-        ' label and porttimer enabled.
+        ' buzz state, so the bonus value and the name label are set again after that call.
         If Button = 2 Then
             ResponseTimer.Enabled = False
             porttimer.Enabled = True
@@ -127,7 +126,7 @@ Partial Friend Class LeaderBoard
             ndigit1 = Val(MenuNew._Texttimer_8.Text)
             timerlabel.Text = CStr(ndigit1)
             Labeltimerstate.Text = "Bonus"
-            namelabel.Text = ""
+            namelabel.Text = "Bonus"
             ResponseTimer.Enabled = True
         End If
 
