@@ -123,10 +123,10 @@ RestartVRA:
             End If
         End If
         If TxtFlag = True Then
-            ' Qnum is reset to 1 and then advanced. So after question 45 the next text question
-            ' shown is number 2.
+            ' Qnum is reset to 0 and then advanced. So after question 45 the next text question
+            ' shown is number 1.
             If Qnum = 45 Then
-                Qnum = 1
+                Qnum = 0
 
             End If
             ' Qnum is advanced before reading. Column 1 of txtQuestions holds the question text

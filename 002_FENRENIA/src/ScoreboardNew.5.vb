@@ -57,10 +57,10 @@ Partial Public Class ScoreboardNew
         If PC_Consts.TxtFlag = True Then
 
 
-            ' At 45, Qnum is reset to 1 before the increment below, so the next question asked is
-            ' row 2.
+            ' At 45, Qnum is reset to 0 before the increment below, so the next question asked is
+            ' row 1.
             If PC_Consts.Qnum = 45 Then
-                PC_Consts.Qnum = 1
+                PC_Consts.Qnum = 0
             End If
 
 
