@@ -316,7 +316,6 @@ Partial Class CutThroat
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
-                MsgBox("true   " & currentSlide)
                 Screen.Show()
                 Screen.PictureBox1.Visible = True
                 PPTViewer.NextSlide()

@@ -414,7 +414,6 @@ Skip:
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
                 PPTViewer.PreviousSlide()
-                result = MsgBox("true   " & currentSlide, MsgBoxStyle.OkOnly)
                 Screen.Show()
                 Screen.PictureBox1.Visible = True
                 PPTViewer.NextSlide()

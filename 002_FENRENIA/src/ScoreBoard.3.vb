@@ -401,7 +401,6 @@ Partial Friend Class ScoreBoard
             End If
 
             If doneThat = True Then
-                MsgBox("true   " & currentSlide)
                 Screen.Show()
             End If
         End If

@@ -158,7 +158,6 @@ Partial Public Class ScoreboardNew
                 Screen.PictureBox1.Visible = True
             End If
             If PC_Consts.doneThat Then
-                MsgBox("true   " & PC_Consts.currentSlide)
                 Screen.Show()
             End If
         End If
