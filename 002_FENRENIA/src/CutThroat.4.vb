@@ -62,6 +62,7 @@ Partial Class CutThroat
                     CurrentQuestNum = CurrentQuestNum + 1
                 Else
                     MsgBox("End of questions")
+                    CurrentQuestNum = CurrentQuestNum + 1
                 End If
             End If
         End If
@@ -340,6 +341,7 @@ Partial Class CutThroat
                 CurrentQuestNum += 1
             Else
                 MsgBox("End of questions")
+                CurrentQuestNum += 1
             End If
         End If
     End Sub

@@ -429,6 +429,7 @@ Partial Friend Class ScoreBoard
                 CurrentQuestNum += 1
             Else
                 MsgBox("End of questions")
+                CurrentQuestNum += 1
             End If
 
         End If
@@ -533,6 +534,7 @@ Partial Friend Class ScoreBoard
                     CurrentQuestNum += 1
                 Else
                     MsgBox("End of questions")
+                    CurrentQuestNum += 1
                 End If
             End If
         End If

@@ -189,6 +189,7 @@ Partial Public Class ScoreboardNew
                 PC_Consts.CurrentQuestNum = PC_Consts.CurrentQuestNum + 1
             Else
                 MsgBox("End of questions")
+                PC_Consts.CurrentQuestNum = PC_Consts.CurrentQuestNum + 1
             End If
         End If
     End Sub
@@ -325,6 +326,7 @@ Partial Public Class ScoreboardNew
                     PC_Consts.CurrentQuestNum = PC_Consts.CurrentQuestNum + 1
                 Else
                     MsgBox("End of questions")
+                    PC_Consts.CurrentQuestNum = PC_Consts.CurrentQuestNum + 1
                 End If
             End If
         End If
