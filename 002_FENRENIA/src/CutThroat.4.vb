@@ -198,7 +198,7 @@ Partial Class CutThroat
 
         ' Text lines are joined with no separator. Only the last line ending in "png" is kept, as
         ' the image name.
-        Do While Strings.Left(SBTextLine(Qnum), 6) <> "ANSWER"
+        Do While Strings.Left(SBTextLine(Qnum), 6) <> "ANSWER" And Strings.Left(SBTextLine(Qnum), 3) <> "EOF"
             If Strings.Right(SBTextLine(Qnum), 3) <> "png" Then
                 s = s & SBTextLine(Qnum)
                 Qnum += 1
@@ -207,6 +207,10 @@ Partial Class CutThroat
                 Qnum += 1
             End If
         Loop
+        If Strings.Left(SBTextLine(Qnum), 3) = "EOF" Then
+            MsgBox("End of question Set")
+            Exit Sub
+        End If
 
         strRepeat = s
         If QuestReadFlag Then

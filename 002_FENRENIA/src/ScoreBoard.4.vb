@@ -102,7 +102,7 @@ Partial Friend Class ScoreBoard
 			' Joins every line up to the ANSWER line, with no separator, into the question text.
 			' Lines ending in "png" are kept as the picture name and not added to the text; if
 			' there are several, the last one wins.
-			While Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER"
+			While Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER" And Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "EOF"
 				If Strings.Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "png" Then
 					st1 = st1 & PC_Consts.SBTextLine(PC_Consts.Qnum)
 
@@ -117,6 +117,10 @@ Partial Friend Class ScoreBoard
 				End If
 
 			End While
+			If Strings.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) = "EOF" Then
+				MsgBox("End of question Set")
+				Exit Sub
+			End If
 			' Saved so the Repeat button can replay exactly this text.
 			PC_Consts.strRepeat = st1
 			If PC_Consts.QuestReadFlag = True Then PC_Consts.Voice.speak(st1, PC_Consts.SpeechInterupt)

@@ -458,7 +458,7 @@ Continue1:
 
 
             ' gets all the information in the cell until it finds the answer...may be more than one cell
-            Do While Microsoft.VisualBasic.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER"
+            Do While Microsoft.VisualBasic.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 6) <> "ANSWER" And Microsoft.VisualBasic.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "EOF"
                 If Microsoft.VisualBasic.Right(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) <> "png" Then
                     strMsg = strMsg & PC_Consts.SBTextLine(PC_Consts.Qnum)
                     PC_Consts.Qnum = PC_Consts.Qnum + 1
@@ -467,6 +467,10 @@ Continue1:
                     PC_Consts.Qnum = PC_Consts.Qnum + 1
                 End If
             Loop
+            If Microsoft.VisualBasic.Left(PC_Consts.SBTextLine(PC_Consts.Qnum), 3) = "EOF" Then
+                MsgBox("End of question Set")
+                Exit Sub
+            End If
             ' The question text is saved here so btnRepeatSB can replay it without parsing the
             ' lines again.
             PC_Consts.strRepeat = strMsg
