@@ -805,7 +805,8 @@ Partial Public Class MenuNew
 
         Loop
 
-        ' i is already one past the last stored line, so the three EOF markers land at i+1 to i+3.
+        ' i is already one past the last stored line, so the EOF markers land at i to i+3.
+        SBTextLine(i) = "EOF"
         SBTextLine(i + 1) = "EOF"
 
         SBTextLine(i + 2) = "EOF"
