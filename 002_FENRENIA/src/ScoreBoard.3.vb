@@ -74,10 +74,9 @@ Partial Friend Class ScoreBoard
             'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
 			Score = Val(ascorelabel.Text)
             Score = Score + Increment
-            ' Only the exact text "Bonus" skips the toss-up count. The "Math Bonus" text set by
-            ' Command20_Click does not. When Playernumber is 255, no player row or toss-up count
-            ' changes.
-            If (namelabel.Text <> "Bonus") And (Playernumber <> 255) Then
+            ' "Bonus" and the "Math Bonus" text set by Command20_Click skip the toss-up count. When
+            ' Playernumber is 255, no player row or toss-up count changes.
+            If (namelabel.Text <> "Bonus") And (namelabel.Text <> "Math Bonus") And (Playernumber <> 255) Then
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + Playernumber + 1, 3) = Str(Val(strName(W * 6 + Playernumber + 1, 3)) + Increment)
@@ -97,7 +96,7 @@ Partial Friend Class ScoreBoard
 
             ' This test is separate from the toss-up test above. With namelabel set to "Time
             ' Expired" and a player chosen, one click counts in both.
-            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Time Expired") Then
+            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Math Bonus") Or (namelabel.Text = "Time Expired") Then
                 ResponseTimer.Enabled = False
                 B_1c = B_1c + 1
                 If B_1a <> 0 Then
@@ -155,7 +154,7 @@ Partial Friend Class ScoreBoard
 			'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
 			Slocal = Val(gscorelabel.Text)
             Slocal = Slocal + Increment
-            If (namelabel.Text <> "Bonus") And (Playernumber <> 255) Then
+            If (namelabel.Text <> "Bonus") And (namelabel.Text <> "Math Bonus") And (Playernumber <> 255) Then
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + Playernumber + 1, 3) = Str(Val(strName(W * 6 + Playernumber + 1, 3)) + Increment)
@@ -169,7 +168,7 @@ Partial Friend Class ScoreBoard
                 End If
             End If
 
-            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Time Expired") Then
+            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Math Bonus") Or (namelabel.Text = "Time Expired") Then
                 ResponseTimer.Enabled = False
                 B_3c = B_3c + 1
                 MsgBox("B_3a+  " & B_3a)
@@ -220,7 +219,7 @@ Partial Friend Class ScoreBoard
 			'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
 			Slocal = Val(bscorelabel.Text)
             Slocal = Slocal + Increment
-            If (namelabel.Text <> "Bonus") And (Playernumber <> 255) Then
+            If (namelabel.Text <> "Bonus") And (namelabel.Text <> "Math Bonus") And (Playernumber <> 255) Then
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 'UPGRADE_WARNING: Val has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="2EED02CB-5C0E-4DC1-AE94-4FAA3A30F51A"'
                 strName(W * 6 + Playernumber + 1, 3) = Str(Val(strName(W * 6 + Playernumber + 1, 3)) + Increment)
@@ -233,7 +232,7 @@ Partial Friend Class ScoreBoard
                 End If
             End If
 
-            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Time Expired") Then
+            If (namelabel.Text = "Bonus") Or (namelabel.Text = "Math Bonus") Or (namelabel.Text = "Time Expired") Then
                 ResponseTimer.Enabled = False
                 B_2c = B_2c + 1
                 If B_2a <> 0 Then
