@@ -292,7 +292,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) - 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) - Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
@@ -339,7 +339,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) - 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) - Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
@@ -384,7 +384,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) - 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) - Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
@@ -428,7 +428,7 @@ Partial Friend Class ScoreBoard
 
 				PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + PC_Consts.Playernumber + 1, 2)) - 1)
 
-				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - Increment)
+				PC_Consts.strName(PC_Consts.W * 6 + 1, 3) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 3)) - Increment)
 
 				PC_Consts.strName(PC_Consts.W * 6 + 1, 2) = Str(Val(PC_Consts.strName(PC_Consts.W * 6 + 1, 2)) - 1)
 
