@@ -394,6 +394,7 @@ LocalErr:
 		Set(ByVal Value As TOneHidVar)
 			On Error GoTo LocalErr
 			FData1 = Value
+			Variable(0) = FData1
 			Exit Property
 LocalErr: 
 			RaiseError(9999, "TFourCh:Data1 Property Set")
@@ -411,6 +412,7 @@ LocalErr:
 		Set(ByVal Value As TOneHidVar)
 			On Error GoTo LocalErr
 			FData2 = Value
+			Variable(1) = FData2
 			Exit Property
 LocalErr: 
 			RaiseError(9999, "TFourCh:Data2 Property Set")
@@ -428,6 +430,7 @@ LocalErr:
 		Set(ByVal Value As TOneHidVar)
 			On Error GoTo LocalErr
 			FData3 = Value
+			Variable(2) = FData3
 			Exit Property
 LocalErr: 
 			RaiseError(9999, "TFourCh:Data3 Property Set")
@@ -463,6 +466,7 @@ LocalErr:
 		Set(ByVal Value As TOneHidVar)
 			On Error GoTo LocalErr
 			FCommand1 = Value
+			Variable(4) = FCommand1
 			Exit Property
 LocalErr: 
 			RaiseError(9999, "TFourCh:Command1 Property Set")
