@@ -97,12 +97,16 @@ Public Class ClassicBoardTests
         Dim board = OpenBoard(nineBySixteen, Sub(menu) menu.ScienceBowlSetupToolStripMenuItem.PerformClick())
         Assert.True(Part(board, "btnA4").Visible)
         Assert.False(Part(board, "gbScoreIncrement").Visible)
+        Arm(board)
+        Press(1, &HFD)
         MouseDown(Part(board, "btnA4"), MouseButtons.Left)
         MouseDown(Part(board, "btnB10"), MouseButtons.Left)
         MouseDown(Part(board, "btnB10"), MouseButtons.Left)
         MouseDown(Part(board, "btnB4"), MouseButtons.Right)
         Assert.Equal("4", board.ascorelabel.Text.Trim())
         Assert.Equal("16", board.bscorelabel.Text.Trim())
+        ' The points of each click go to the player on the board (row 2) and to that team (row 1).
+        Assert.Equal({20, 20}, {Val(strName(2, 3)), Val(strName(1, 3))})
     End Sub
 
     <Theory>

@@ -136,6 +136,11 @@ Public Class ModeratorTests
         CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
         Assert.Equal("How many legs has a spider?", question.Text)
         Assert.False(answer.Visible)
+
+        ' After the 45th question the set starts again at question 1.
+        Qnum = 45
+        CType(Part(shown, "btnAskQuestion"), Button).PerformClick()
+        Assert.Equal("What is the capital of France?", question.Text)
     End Sub
 
     <Theory>
@@ -221,6 +226,14 @@ Public Class ModeratorTests
         MouseDown(Part(shown, "btnAnsSB"), MouseButtons.Left)
         Assert.Equal("ANSWER: MITOCHONDRION", question.Text)
 
+        nextQuestion.PerformClick()
+        Pump()
+        Assert.Contains("End of question Set", Messages)
+
+        ' A last question with no ANSWER line ends at the end markers.
+        Messages.Clear()
+        SBTextLine(11) = "3) CHEMISTRY What is the symbol for gold?"
+        Qnum = 11
         nextQuestion.PerformClick()
         Pump()
         Assert.Contains("End of question Set", Messages)
