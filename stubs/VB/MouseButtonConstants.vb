@@ -1,5 +1,5 @@
 ' Stands in for MSComctlLib.MouseButtonConstants, the mouse button enum of the VB6 common
-' controls library (MSCOMCTL.OCX), which ScoreboardNew.3.vb compares a mouse button with.
+' controls library (MSCOMCTL.OCX), which ScoreboardNew.Clocks.vb compares a mouse button with.
 Namespace MSComctlLib
 
     Public Enum MouseButtonConstants
