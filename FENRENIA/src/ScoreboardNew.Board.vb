@@ -171,7 +171,7 @@ Partial Public Class ScoreboardNew
         Seconds = Val(Strings.Right(CStr(MenuNew._Texttimer_6.Text), 2))
         SecString = Mid(Str(Seconds), 2)
         If Seconds < 10 Then
-            SecString = "0" & Mid(Str(Seconds), 2)
+            SecString = "0" & SecString
         End If
         ' A zero seconds value is always shown as "00".
         If Seconds = 0 Then
