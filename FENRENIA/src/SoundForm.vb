@@ -96,7 +96,7 @@ Public Class SoundForm
                 strName(63, 1) = strSoundFile
                 Label7.Text = "Team 8 Buzz-in sound assigned" & Sound(10)
         End Select
-        If indx >= 0 AndAlso indx <= 9 Then
+        If indx >= 0 Then
             Label7.Visible = True
             Timer1.Enabled = True
         End If
