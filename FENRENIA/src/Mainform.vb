@@ -570,14 +570,17 @@ Friend Class MainForm
                         Call LightLed(RptCnt, RawData)
                     End If
                     ' Timer2 is a 2500 ms one-shot whose Tick clears Enabled; the read loop below
-                    ' also ends once Enabled is False.
+                    ' also ends once Enabled is False. Tick cannot run while the loop holds the UI
+                    ' thread, so the loop clears Enabled itself once the interval has passed.
                     Timer2.Enabled = True
+                    TimeDiff = Environment.TickCount
 
                     Do
                         If FourCh(RptCnt).ReadAllReports() Then
                             RawData = FourCh(RptCnt).Data1.UnScaledValue
                             HiRaw = FourCh(RptCnt).Data3.UnScaledValue
                         End If
+                        If Environment.TickCount - TimeDiff >= Timer2.Interval Then Timer2.Enabled = False
                     Loop While Not (RawData = 255) And Timer2.Enabled
 
                 End If
@@ -594,11 +597,13 @@ Friend Class MainForm
                         Call LightLed(RptCnt, RawData)
                     End If
                     Timer2.Enabled = True
+                    TimeDiff = Environment.TickCount
                     Do
                         If FourCh(RptCnt).ReadAllReports() Then
                             RawData = FourCh(RptCnt).Data1.UnScaledValue
                             HiRaw = FourCh(RptCnt).Data3.UnScaledValue
                         End If
+                        If Environment.TickCount - TimeDiff >= Timer2.Interval Then Timer2.Enabled = False
                     Loop While Timer2.Enabled And (Not (HiRaw = 255) Or Not (RawData = 255))
                 End If
 
