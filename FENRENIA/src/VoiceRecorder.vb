@@ -51,7 +51,7 @@ Public Class VoiceRecorder
                 txtFolder.BackColor = Color.Lime
 
             Catch exc As Exception
-                Throw New Exception("Failed to create new question folder.Check folder name and try again.")
+                MsgBox("Failed to create new question folder.Check folder name and try again.")
             End Try
         End If
 
@@ -93,11 +93,16 @@ Public Class VoiceRecorder
     Private Sub btnFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinish.Click
         Dim Infopath As String
         Infopath = SetUpFilePath & "\VRQ" & txtFolder.Text & "\Info.txt"
+        If Not Directory.Exists(SetUpFilePath & "\VRQ" & txtFolder.Text) Then
+            MsgBox("Create the question folder before clicking Finish.")
+            Exit Sub
+        End If
         Dim FileWriter As StreamWriter = New StreamWriter(Infopath)
         FileWriter.WriteLine("VRQuestions")
-        ' counter is already the number of the next question, so the count written is counter - 1.
-        ' For example, after Next moves from A2 to Q3 it writes 2, with Str's leading space.
-        FileWriter.WriteLine(Str(counter - 1))
+        ' On a Q name counter is already the number of the next question, so the count written is
+        ' counter - 1; on an A name that question is answered and counts. For example, after Next
+        ' moves from A2 to Q3 it writes 2, and on A3 it writes 3, with Str's leading space.
+        FileWriter.WriteLine(Str(If(Mid(txtFileName.Text, 1, 1) = "A", counter, counter - 1)))
         FileWriter.WriteLine(TextBox2.Text)
         FileWriter.Close()
         FileWriter.Dispose()

@@ -66,6 +66,27 @@ Public Class VoiceRecorderTests
     End Sub
 
     <Fact>
+    Public Sub FinishOnAnAnswerCountsItsQuestion()
+        Dim recorder = OpenRecorder("Answered")
+        RecordClip(recorder)
+        recorder.btnNext.PerformClick()
+        RecordClip(recorder)
+        recorder.btnFinish.PerformClick()
+        Assert.Equal(" 1", File.ReadAllLines(Path.Combine(Documents, "VRQAnswered", "Info.txt"))(1))
+    End Sub
+
+    <Fact>
+    Public Sub AFolderThatCannotBeMadeIsReportedAndFinishWaitsForOne()
+        File.WriteAllText(Path.Combine(Documents, "VRQTaken"), "")
+        Dim recorder = OpenRecorder("Taken")
+        Assert.Equal({"Failed to create new question folder.Check folder name and try again."}, Messages)
+        recorder.btnFinish.PerformClick()
+        Pump()
+        Assert.Equal("Create the question folder before clicking Finish.", Messages.Last())
+        Assert.True(recorder.Visible)
+    End Sub
+
+    <Fact>
     Public Sub FinishedSetLoadsInTheComputerModerator()
         Dim recorder = OpenRecorder("Load")
         recorder.TextBox2.Text = "Two recorded questions"
