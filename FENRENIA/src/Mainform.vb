@@ -228,6 +228,8 @@ Friend Class MainForm
             pd.DefaultPageSettings.Margins.Top = 25
             ' Each print job starts at the first line.
             LineIndex = 0
+            LineArray = Split(ResultsMemo.Text, vbNewLine)
+            LineCount = LineArray.Length
             Dim ppvw As PrintDialog = New PrintDialog
             ppvw.Document = pd
 
@@ -330,8 +332,9 @@ Friend Class MainForm
         'Rebind the remaining channel sets to the agent
         For i = 1 To FourCh.Count()
             FourChan = CType(FourCh.Item(i), TFourCh)
-            'change HIDagent to serve this device
-            Dim PC_model As Integer = 8
+            'change HIDagent to serve this device: sets were added one to each opened interface,
+            'in order, so set i is the (i - 1)th interface still open
+            Dim PC_model As Integer = HIDagent.SelectOpenedIntf(i - 1)
             HIDagent.SetCurrentIntfNum(PC_model)
             RetCode = HIDagent.CurrentIntf_Handle()
             FourChan.ReBind(HIDagent)
@@ -727,7 +730,7 @@ Friend Class MainForm
         For j = 1 To FourCh.Count()
             If FourCh(j).ReadAllReports() Then
                 data = FourCh(j).Data1.UnScaledValue
-                data2 = FourCh(j).Data2.UnScaledValue \ data = FourCh(j).Data1.UnScaledValue
+                data2 = FourCh(j).Data2.UnScaledValue
                 data3 = FourCh(j).Data3.UnScaledValue
                 data4 = FourCh(j).Data4.UnScaledValue
             End If
@@ -840,7 +843,8 @@ Friend Class MainForm
                                 Response2 = "Team Modules 3-4 are connected and working."
                                 bolTeams(2) = True
                                 bolTeams(3) = True
-                            Case &H80
+                            ' As in ParseModel, 2 or 3 in the low three bits is the team 5-6 module.
+                            Case 2, 3
                                 Response2 = "Team Modules 5-6 are connected and working."
                                 bolTeams(4) = True
                                 bolTeams(5) = True
@@ -1338,7 +1342,7 @@ Friend Class MainForm
                         Exit For
                     End If
                 Next
-                Playernumber = RedFlags
+                Playernumber = (RedFlags + 3) Mod 5 + 1
             End If
 
         End If

@@ -27,18 +27,23 @@ Public Class ParseModelTests
         Assert.Equal(player, Playernumber)
     End Sub
 
-    ''' <summary>Two buttons of one module down in the same report: one of the two is taken.</summary>
-    <Fact>
-    Public Sub Model4097TwoButtonsAtOnceGiveOneOfThem()
-        Start(4097, 2)
+    ''' <summary>
+    ''' Two buttons of one module down in the same report: one of the two is taken. Model 4097:
+    ''' bit 0 and bit 1 down, players 5 and 1 of team 0. Model 272: bit 1 and bit 4 down, players
+    ''' 1 and 4.
+    ''' </summary>
+    <Theory>
+    <InlineData(4097, &HFC, 1, 5)>
+    <InlineData(272, &HED, 1, 4)>
+    Public Sub TwoButtonsAtOnceGiveOneOfThem(model As Integer, data1 As Integer, player As Integer, otherPlayer As Integer)
+        Start(model, 2)
         Dim seen As New HashSet(Of Integer)
         For i = 1 To 8
-            ' Bit 0 and bit 1 down: players 5 and 1 of team 0.
-            ArmAndPress(1, &HFC)
+            ArmAndPress(1, data1)
             Assert.Equal(0, W)
             seen.Add(Playernumber)
         Next
-        Assert.Subset(New HashSet(Of Integer) From {1, 5}, seen)
+        Assert.Subset(New HashSet(Of Integer) From {player, otherPlayer}, seen)
     End Sub
 
     ''' <summary>

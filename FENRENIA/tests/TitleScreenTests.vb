@@ -22,6 +22,14 @@ Public Class TitleScreenTests
     End Sub
 
     <Fact>
+    Public Sub Model512MarksTheTeamsOfEachTwoTeamModule()
+        Dim main = Start(512, 3)
+        Assert.Contains("Team Modules 5-6 are connected and working.", main.ResultsMemo.Text)
+        Assert.True(FENRENIA.PC_Consts.bolTeams(4))
+        Assert.True(FENRENIA.PC_Consts.bolTeams(5))
+    End Sub
+
+    <Fact>
     Public Sub Model712ShowsTheReceiverChannel()
         Dim main = Start(712, 1)
         Assert.Contains("712", main.PidLabel.Text)
