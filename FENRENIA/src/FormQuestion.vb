@@ -122,7 +122,6 @@ Partial Friend Class FormQuestion
         If PC_Consts.QuestReadFlag = True Then
             Voice.speak(PC_Consts.txtQuestions(PC_Consts.Qnum, 1), 3)
         End If
-        PC_Consts.Qnum = PC_Consts.Qnum + 1
     End Sub
 
 End Class
