@@ -9,10 +9,9 @@ Partial Public Class MenuNew
         tsmiCompMod.Checked = False
         tsmiNone.Checked = False
         WriteOptionList()
-        ' On each activation only model 712 with five players keeps the fifth-player fields. Every
-        ' other model has them hidden again, including 272, 901 and 512, which Load showed them
-        ' for.
-        If PC_Consts.nModel = 712 And PC_Consts.PlayersperTeam = 5 Then
+        ' On each activation models 272, 901 and 512, which Load showed them for, and model 712
+        ' with five players keep the fifth-player fields. Every other model has them hidden again.
+        If PC_Consts.nModel = 272 Or PC_Consts.nModel = 901 Or PC_Consts.nModel = 512 Or PC_Consts.nModel = 712 And PC_Consts.PlayersperTeam = 5 Then
             Me.ShowPlayerFive()
         Else
             Me.HidePlayerFive()
@@ -58,9 +57,9 @@ Partial Public Class MenuNew
             RFWirelessOptionsToolStripMenuItem.Enabled = False
         End If
 
-        ' Teams is only incremented here, never reset, so the count adds on to whatever value it
-        ' already held.
+        ' Teams is counted afresh, so a set-up form opened again does not add to the earlier count.
         Dim u As Integer
+        PC_Consts.Teams = 0
         For u = 0 To 7
             If PC_Consts.bolTeams(u) = True Then
                 PC_Consts.Teams = PC_Consts.Teams + 1
@@ -345,7 +344,8 @@ Partial Public Class MenuNew
 
         FillNameArray()
         Dim u As Int16
-        ' Same counting as Load: Teams is added to, not reset.
+        ' Same counting as Load: Teams is counted afresh.
+        PC_Consts.Teams = 0
         For u = 0 To 7
             If PC_Consts.bolTeams(u) = True Then
                 PC_Consts.Teams = PC_Consts.Teams + 1

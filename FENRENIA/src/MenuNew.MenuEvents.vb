@@ -185,16 +185,19 @@ Partial Public Class MenuNew
         key1 = e.KeyCode
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
-            ' A rejected key replaces the whole box contents, not just the last character typed.
+            ' A rejected key replaces the whole box contents, not just the last character typed,
+            ' and is not typed itself.
             Me._Texttimer_9.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
     End Sub
 
     ''' <summary>
-    ''' Checks a KeyCode, not a typed character. Top-row digit keys are 48 to 57 and are accepted.
-    ''' Numpad digits have codes 96 to 105, so they fall to Case Else and are rejected. Empty Case
-    ''' arms mean the key is accepted.
+    ''' Checks a KeyCode, not a typed character. Top-row digit keys are 48 to 57 and are accepted,
+    ''' and so are Shift (16) and the arrow keys (37 to 40), which type nothing. Numpad digits have
+    ''' codes 96 to 105, so they fall to Case Else and are rejected. Empty Case arms mean the key
+    ''' is accepted.
     ''' </summary>
     Private Function funcDigiCheck(ByVal keycaught As Short) As Boolean
         ' if keycaught is a digit or delete return true.   False otherwise
@@ -203,7 +206,7 @@ Partial Public Class MenuNew
         boolANS = True
         Select Case keycaught
 
-            Case 8, 13, 11, 46
+            Case 8, 13, 11, 16, 37 To 40, 46
             Case 48 To 58
 
             Case Else
@@ -225,6 +228,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me._Texttimer_8.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -239,6 +243,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me._Texttimer_7.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -253,6 +258,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me._Texttimer_10.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -266,6 +272,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore0.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -279,6 +286,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore1.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -292,6 +300,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore2.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -305,6 +314,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore3.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -318,6 +328,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore4.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -331,6 +342,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore5.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -344,6 +356,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore6.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
     End Sub
@@ -356,6 +369,7 @@ Partial Public Class MenuNew
         boolReturn = funcDigiCheck(key1)
         If boolReturn = False Then
             Me.txtScore7.Text = Chr(00)
+            e.SuppressKeyPress = True
             Exit Sub
         End If
 
@@ -727,15 +741,13 @@ Partial Public Class MenuNew
         End If
 
 
-        StatsFlag = False
         WriteOptionList()
     End Sub
 
     ''' <summary>
-    ''' Loads a question file chosen by the operator. The path is split by position, not by
-    ''' searching for a separator. The file name must be exactly 12 characters, such as
-    ''' "SBround1.txt". For "C:\Qs\SBround1.txt", pngDirectory becomes "C:\Qs\" and sbTxtFile
-    ''' becomes "SBround1". A name of any other length splits in the wrong place.
+    ''' Loads a question file chosen by the operator. The path is split where the file name
+    ''' starts. For "C:\Qs\SBround1.txt", pngDirectory becomes "C:\Qs\" and sbTxtFile becomes
+    ''' "SBround1", the first eight characters of the name.
     ''' </summary>
     Sub SBLoadQuestions()
 
@@ -758,7 +770,7 @@ Partial Public Class MenuNew
 
             QQQFile = MyOpenFileDialog.FileName
             intPeriod = QQQFile.Length
-            intPeriod = intPeriod - 12
+            intPeriod = intPeriod - Len(Path.GetFileName(QQQFile))
             pngDirectory = Microsoft.VisualBasic.Left(QQQFile, intPeriod)
             sbTxtFile = Mid(QQQFile, intPeriod + 1, 8)
             ' Loading this kind of question file switches off the other two question sources.

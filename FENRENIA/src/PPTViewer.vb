@@ -116,11 +116,14 @@ Public Class PPTViewer
         OpenFileDialog1.Filter = "PowerPoint Files (*.ppt;*.pptx*.pps)|*.ppt;*.pptx;*.pps||"
         CompModerator.Hide()
 
+        ' A cancelled dialog clears PPTFlag, which the caller set before, so no PowerPoint source
+        ' stands without a file.
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             PPTFile = OpenFileDialog1.FileName
+        Else
+            PPTFlag = False
+            Exit Sub
         End If
-        ' PPTFlag is set even when the dialog is cancelled, and PPTFile then keeps whatever value
-        ' it held before.
         PPTFlag = True
 
         MsgBox("Power Point file will load when playing screen opens")

@@ -4,8 +4,8 @@ Imports SpeechLib
 
 ''' <summary>
 ''' The computer moderator, the computer voice and the text-to-speech editor, through the
-''' program's own forms. The loaders open a file dialog that tests cannot answer, so each test
-''' leaves the shared state as the loader leaves it after reading the test's question file.
+''' program's own forms. The board tests leave the shared state as the loader leaves it after
+''' reading the test's question file; the loaders' own tests answer their file dialog.
 ''' </summary>
 Public Class ModeratorTests
     Implements IDisposable
@@ -94,6 +94,26 @@ Public Class ModeratorTests
         Assert.False(SBFlag)
         Assert.False(moderator.cb1.Checked)
         Assert.False(Forms.MenuNew.QuestionOptionsToolStripMenuItem.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub ScienceBowlFileLoadsWithTheFolderOfItsPictures()
+        Dim moderator = OpenModerator()
+        FileToChoose = Path.Combine(Folder, "round2.txt")
+        File.WriteAllLines(FileToChoose, {"SB round 2", "TOSS-UP", "1) EARTH What is the largest ocean?", "ANSWER: PACIFIC"})
+        moderator.ListBox1.SelectedIndex = 1
+        Pump()
+        Assert.Equal(Folder & Path.DirectorySeparatorChar, pngDirectory)
+        Assert.Equal({"TOSS-UP", "1) EARTH What is the largest ocean?", "ANSWER: PACIFIC", "EOF"}, SBTextLine.Skip(1).Take(4))
+    End Sub
+
+    <Fact>
+    Public Sub PowerPointSourceIsDroppedWhenNoFileIsChosen()
+        Dim moderator = OpenModerator()
+        FileToChoose = Nothing
+        moderator.ListBox1.SelectedIndex = 3
+        Pump()
+        Assert.False(PPTFlag)
     End Sub
 
     <Theory>

@@ -10,7 +10,7 @@ Imports HIDagentXStub
 Module ProgramRun
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
-    ''' <summary>The file an Open or Save dialog chooses.</summary>
+    ''' <summary>The file an Open or Save dialog chooses; Nothing cancels the dialog.</summary>
     Public FileToChoose As String
     Private WithEvents DialogTimer As New Timer With {.Interval = 50}
 
@@ -116,10 +116,11 @@ Module ProgramRun
         Raise(target, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
     End Sub
 
-    ''' <summary>A key pressed while the control has the focus.</summary>
-    Public Sub KeyDown(target As Control, keyCode As Keys)
-        Raise(target, "OnKeyDown", New KeyEventArgs(keyCode))
-    End Sub
+    ''' <summary>A key pressed while the control has the focus; its arguments as the handlers left them.</summary>
+    Public Function KeyDown(target As Control, keyCode As Keys) As KeyEventArgs
+        KeyDown = New KeyEventArgs(keyCode)
+        Raise(target, "OnKeyDown", KeyDown)
+    End Function
 
     ''' <summary>A control of a form by name, for the controls the forms keep Friend.</summary>
     Public Function Part(form As Form, name As String) As Control
@@ -142,6 +143,8 @@ Module ProgramRun
                 Dim fileName = controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
                 If fileName Is Nothing Then
                     f.DialogResult = Answer
+                ElseIf FileToChoose Is Nothing Then
+                    controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Cancel").PerformClick()
                 Else
                     fileName.Text = FileToChoose
                     controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()

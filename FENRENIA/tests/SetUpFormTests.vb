@@ -29,23 +29,35 @@ Public Class SetUpFormTests
     End Sub
 
     <Fact>
-    Public Sub ClosingWithoutASavedSetUpAsksToSave()
+    Public Sub ClosingWithoutASavedSetUpAsksToSaveAndOpeningAgainCountsTheTeamsOnce()
         Dim menu = OpenSetUp()
         FENRENIA.PC_Consts.NoSetUpFlag = True
         Answer = DialogResult.No
         menu.Close()
         Pump()
         Assert.Contains(Messages, Function(m) m.Contains("has not been saved"))
+        Forms.MainForm.DoneBtn.PerformClick()
+        Pump()
+        Assert.Equal(2, FENRENIA.PC_Consts.Teams)
+    End Sub
+
+    <Fact>
+    Public Sub FifthPlayerStaysOnTheSetUpFormOfAFiveButtonModel()
+        Dim menu = OpenSetUp(272)
+        Activate(menu)
+        Assert.True(menu._Text_5.Visible)
     End Sub
 
     <Fact>
     Public Sub TimerAndScoreBoxesTakeDigitsOnly()
         Dim menu = OpenSetUp()
         KeyDown(menu._Texttimer_9, Keys.D6)
+        KeyDown(menu._Texttimer_9, Keys.Left)
+        KeyDown(menu._Texttimer_9, Keys.ShiftKey)
         Assert.Equal("60", menu._Texttimer_9.Text)
         Assert.Empty(Messages)
         menu.txtScore1.Text = "7"
-        KeyDown(menu.txtScore1, Keys.A)
+        Assert.True(KeyDown(menu.txtScore1, Keys.A).SuppressKeyPress)
         Pump()
         Assert.DoesNotContain("7", menu.txtScore1.Text)
         Assert.Equal({"Enter a digit 1-9"}, Messages)
