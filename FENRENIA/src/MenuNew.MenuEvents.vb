@@ -781,6 +781,7 @@ Partial Public Class MenuNew
 
         Else
             MsgBox("Request canceled or question file not found")
+            SBFlag = False
             Exit Sub
         End If
 

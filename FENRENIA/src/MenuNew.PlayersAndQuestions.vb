@@ -279,6 +279,7 @@ Partial Public Class MenuNew
             VRFlag = True
         Else
             MsgBox("Request canceled or question file not found")
+            VRFlag = False
             Exit Sub
         End If
         Dim filestream As New System.IO.StreamReader(QuestionFile)

@@ -651,6 +651,7 @@ Partial Public Class MenuNew
                 PC_Consts.QQQFile = LoadQFile.FileName
             Else
                 MsgBox("Request canceled or question file not found")
+                PC_Consts.TxtFlag = False
                 Exit Sub
             End If
 
@@ -698,6 +699,7 @@ Partial Public Class MenuNew
                 PC_Consts.QQQFile = LoadQFile.FileName
             Else
                 MsgBox("Request canceled or question file not found")
+                PC_Consts.TxtFlag = False
                 Exit Sub
             End If
 

@@ -107,13 +107,19 @@ Public Class ModeratorTests
         Assert.Equal({"TOSS-UP", "1) EARTH What is the largest ocean?", "ANSWER: PACIFIC", "EOF"}, SBTextLine.Skip(1).Take(4))
     End Sub
 
-    <Fact>
-    Public Sub PowerPointSourceIsDroppedWhenNoFileIsChosen()
+    ''' <summary>Triple Q, Science Bowl, text, PowerPoint and voice recorder sources.</summary>
+    <Theory>
+    <InlineData(0)>
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(5)>
+    Public Sub SourceIsDroppedWhenNoFileIsChosen(source As Integer)
         Dim moderator = OpenModerator()
         FileToChoose = Nothing
-        moderator.ListBox1.SelectedIndex = 3
+        moderator.ListBox1.SelectedIndex = source
         Pump()
-        Assert.False(PPTFlag)
+        Assert.False(TxtFlag Or SBFlag Or PPTFlag Or VRFlag)
     End Sub
 
     <Theory>
