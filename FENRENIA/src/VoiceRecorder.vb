@@ -87,7 +87,8 @@ Public Class VoiceRecorder
         Dim myFile As String
         myFile = SetUpFilePath & "\VRQ" & txtFolder.Text & "\" & txtFileName.Text
         MsgBox(myFile)
-        My.Computer.Audio.Play(myFile)
+        ' A clip whose save failed, as into a folder not yet made, is not there to play.
+        If File.Exists(myFile) Then My.Computer.Audio.Play(myFile)
     End Sub
 
     Private Sub btnFinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinish.Click

@@ -76,10 +76,14 @@ Public Class VoiceRecorderTests
     End Sub
 
     <Fact>
-    Public Sub AFolderThatCannotBeMadeIsReportedAndFinishWaitsForOne()
+    Public Sub AFolderThatCannotBeMadeIsReportedAndPlayAndFinishWaitForOne()
         File.WriteAllText(Path.Combine(Documents, "VRQTaken"), "")
         Dim recorder = OpenRecorder("Taken")
         Assert.Equal({"Failed to create new question folder.Check folder name and try again."}, Messages)
+        RecordClip(recorder)
+        recorder.btnPlay.PerformClick()
+        Pump()
+        Assert.EndsWith("\VRQTaken\Q1.wav", Messages.Last())
         recorder.btnFinish.PerformClick()
         Pump()
         Assert.Equal("Create the question folder before clicking Finish.", Messages.Last())
